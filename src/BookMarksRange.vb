@@ -64,6 +64,20 @@ Partial Public Class BookMarksRange
 
     End Sub
 
+    ''' <summary>
+    ''' 开始书签处的表格
+    ''' </summary>
+    Public Function Table() As Word.Table
+        Return CType(app.ActiveDocument, Word._Document).Bookmarks(bookMarkStart).Range.Tables(1)
+    End Function
+
+    ''' <summary>
+    ''' 复制开始书签处的内容，供CopyAndPaste粘贴
+    ''' </summary>
+    Public Sub Copy()
+        CType(app.ActiveDocument, Word._Document).Bookmarks(bookMarkStart).Range.Copy()
+    End Sub
+
     Public Sub CopyAndPaste(i As Integer)
         Me.Copy()
         ' Zero or negative i pastes nothing, yet the clipboard is still cleared.

@@ -202,4 +202,11 @@ Module DocUtilsModule
         End If
     End Function
 
+    ''' <summary>
+    ''' 将文本写入指定书签
+    ''' </summary>
+    Public Sub InputDocByBookmark(ByVal bookMark As String, ByVal text As String)
+        g_doc.Bookmarks(bookMark).Range.Text = text
+    End Sub
+
 End Module
