@@ -1,0 +1,121 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports Microsoft.Office.Interop
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' 测试辅助：在STA线程上运行、打开发布文档的副本、清空数据表、代替用户回答消息框并记下其文字
+''' </summary>
+Module Harness
+    ''' <summary>本次对话框中弹出的消息</summary>
+    Public Messages As New List(Of String)
+
+    ''' <summary>在一个STA线程上运行，如Word运行插件一样，并把其中的失败抛回测试</summary>
+    Public Sub OnUi(ByVal action As Action)
+        Dim failure As Exception = Nothing
+        Dim thread As New Thread(Sub()
+                                     Try
+                                         action()
+                                     Catch ex As Exception
+                                         failure = ex
+                                     End Try
+                                 End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        thread.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+    End Sub
+
+    ''' <summary>最近一份文档副本的路径</summary>
+    Public CopyPath As String
+
+    ''' <summary>发布文档的副本（默认文件名不变，放在新目录中），由Word替身打开</summary>
+    Public Function OpenCopy(ByVal fileName As String, Optional ByVal copyName As String = Nothing) As Word.Application
+        Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(dir)
+        CopyPath = Path.Combine(dir, If(copyName, fileName))
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Documents", fileName), CopyPath)
+        Dim app As New Word.Application()
+        app.Documents.Open(CopyPath)
+        Return app
+    End Function
+
+    ''' <summary>重新读入保存在文件中的文档</summary>
+    Public Function Reopen() As Word.Document
+        Return New Word.Application().Documents.Open(CopyPath)
+    End Function
+
+    Public Sub ClearData()
+        DBHelper.OpenConn()
+        For Each table As String In {"pesonnel_info", "proj_basicinfo", "treatise_info"}
+            Call New SQLite.SQLiteCommand("DELETE FROM " & table, DBHelper.GetConn()).ExecuteNonQuery()
+        Next
+        DBHelper.CloseConn()
+    End Sub
+
+    ''' <summary>查询结果，每行一个字符串数组</summary>
+    Public Function Query(ByVal sql As String) As List(Of String())
+        Dim rows As New List(Of String())
+        DBHelper.OpenConn()
+        Dim reader As SQLite.SQLiteDataReader = New SQLite.SQLiteCommand(sql, DBHelper.GetConn()).ExecuteReader()
+        While reader.Read()
+            rows.Add(Enumerable.Range(0, reader.FieldCount).Select(Function(i) reader(i).ToString()).ToArray())
+        End While
+        reader.Close()
+        DBHelper.CloseConn()
+        Return rows
+    End Function
+
+    ''' <summary>单元格文字，去掉Word的单元格结束符</summary>
+    Public Function CellText(ByVal table As Word.Table, ByVal row As Integer, ByVal column As Integer) As String
+        Return filterWordTableText(table.Cell(row, column).Range.Text)
+    End Function
+
+    ''' <summary>
+    ''' 如Word的插件按钮一样打开文档对应的窗体，在窗体的消息循环中运行script，之后关闭窗体
+    ''' </summary>
+    Public Sub RunDialog(ByVal app As Word.Application, Optional ByVal script As Action(Of Form) = Nothing)
+        Messages.Clear()
+        Dim failure As Exception = Nothing
+        Dim dismisser As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler dismisser.Tick, Sub() AnswerMessageBoxes()
+        Dim starter As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler starter.Tick, Sub()
+                                     starter.Stop()
+                                     Try
+                                         If script IsNot Nothing Then script(g_form)
+                                     Catch ex As Exception
+                                         failure = ex
+                                     End Try
+                                     If g_form IsNot Nothing Then g_form.Close()
+                                     ' A section left in editing refuses the close; the test has failed then.
+                                     If g_form IsNot Nothing Then
+                                         failure = If(failure, New Exception("the dialog refused to close"))
+                                         _UCStateTables.Clear()
+                                         g_form.Close()
+                                     End If
+                                 End Sub
+        dismisser.Start()
+        starter.Start()
+        Try
+            Dim addIn As New ThisAddIn(app)
+            addIn.ShowForm()
+        Finally
+            starter.Stop()
+            dismisser.Stop()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+    End Sub
+
+    ''' <summary>回答所有打开的消息框（确定），记下其文字</summary>
+    Private Sub AnswerMessageBoxes()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = DialogResult.OK
+            End If
+        Next
+    End Sub
+End Module
