@@ -119,3 +119,45 @@ Module Harness
         Next
     End Sub
 End Module
+
+''' <summary>
+''' 像用户一样操作窗体：选择左侧节点、点击按钮、从代码树中选代码
+''' </summary>
+Module FormActions
+    ''' <summary>选中左侧树中Tag为tag的节点，返回显示出来的栏目</summary>
+    Public Function ShowSection(ByVal form As Form, ByVal tag As String) As Control
+        Dim tv As TreeView = CType(form.Controls.Find("tvContent", True)(0), TreeView)
+        tv.SelectedNode = AllNodes(tv.Nodes).First(Function(n) tag.Equals(n.Tag))
+        Return form.Controls.Find("pnlContent", True)(0).Controls(0)
+    End Function
+
+    Public Function AllNodes(ByVal nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
+    End Function
+
+    Public Function Button(ByVal form As Form, ByVal name As String) As Button
+        Return CType(form.Controls.Find(name, True)(0), Button)
+    End Function
+
+    Public Sub Press(ByVal form As Form, ByVal name As String)
+        Button(form, name).PerformClick()
+    End Sub
+
+    ''' <summary>聚焦代码栏，再用鼠标在左下角代码树中点击代码为code的节点</summary>
+    Public Sub PickCode(ByVal form As Form, ByVal box As Control, ByVal code As String)
+        box.Focus()
+        Dim tv As TreeView = CType(form.Controls.Find("tvCode", True)(0), TreeView)
+        Dim node As TreeNode = tv.Nodes.Find(code, True).First()
+        node.EnsureVisible()
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, node.Bounds.X + 2, node.Bounds.Y + node.Bounds.Height \ 2, 0)
+        For Each name As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tv, {click})
+        Next
+    End Sub
+
+    ''' <summary>点进文本框并输入</summary>
+    Public Sub Fill(ByVal box As Control, ByVal text As String)
+        box.Focus()
+        box.Text = text
+    End Sub
+End Module
