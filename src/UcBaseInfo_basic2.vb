@@ -185,6 +185,8 @@ Public Class UcBaseInfo_basic2
                     sqlCom2.Parameters.Add(New SQLiteParameter("@doc_type", g_docType))
                     sqlCom2.ExecuteNonQuery()
                 End If
+                ' A reader left open keeps the closed connection's lock on the file.
+                reader.Close()
                 DBHelper.CloseConn()
             End If
         Catch ex As Exception

@@ -160,4 +160,16 @@ Module FormActions
         box.Focus()
         box.Text = text
     End Sub
+
+    ''' <summary>按名字填写栏目中的文本框，成对给出名字和值；以#开头的值是从代码树中点选的代码</summary>
+    Public Sub FillAll(ByVal form As Form, ByVal section As Control, ByVal ParamArray pairs As String())
+        For i As Integer = 0 To pairs.Length - 1 Step 2
+            Dim box As Control = section.Controls.Find(pairs(i), True)(0)
+            If pairs(i + 1).StartsWith("#") Then
+                PickCode(form, box, pairs(i + 1).Substring(1))
+            Else
+                Fill(box, pairs(i + 1))
+            End If
+        Next
+    End Sub
 End Module
