@@ -68,7 +68,7 @@ INSERT INTO code_info (code, name, parent_code, tag) VALUES
     ('21', '大学本科', '0', 'degreeOfEducation'),
     ('31', '大学专科', '0', 'degreeOfEducation'),
     ('1', '是', '0', 'yesOrNo'),
-    ('0', '否', '0', 'yesOrNo'),
+    ('2', '否', '0', 'yesOrNo'),
     ('1', '在站博士后', '0', 'postdoctor'),
     ('2', '出站博士后', '0', 'postdoctor'),
     ('3', '非博士后', '0', 'postdoctor'),

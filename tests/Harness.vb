@@ -83,6 +83,8 @@ Module Harness
         AddHandler dismisser.Tick, Sub() AnswerMessageBoxes()
         Dim starter As New Windows.Forms.Timer With {.Interval = 200}
         AddHandler starter.Tick, Sub()
+                                     ' Only once the dialog is up; a message box can pump this timer too.
+                                     If g_form Is Nothing OrElse Not g_form.Visible Then Return
                                      starter.Stop()
                                      Try
                                          If script IsNot Nothing Then script(g_form)
@@ -171,5 +173,11 @@ Module FormActions
                 Fill(box, pairs(i + 1))
             End If
         Next
+    End Sub
+
+    ''' <summary>在列表中点击第index行</summary>
+    Public Sub ClickRow(ByVal grid As DataGridView, ByVal index As Integer)
+        grid.CurrentCell = grid.Rows(index).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, index)})
     End Sub
 End Module

@@ -74,4 +74,88 @@ Public Class ListSectionTests
                                 End Sub)
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub FruitsLoadFromTheDocumentAndAreSavedInGridOrder()
+        OnUi(Sub()
+                 Dim app = OpenCopy("申请书.xml")
+                 Dim table As Word.Table = app.ActiveDocument.Bookmarks("成果").Range.Tables(1)
+                 For Each cell In {"1", "2018-01-01", "成果甲", "教育部", "一等", "1"}.Select(Function(t, c) New With {t, c})
+                     table.Cell(3, cell.c + 1).Range.Text = cell.t
+                 Next
+                 RunDialog(app, Sub(form)
+                                    Dim uc = CType(ShowSection(form, "3_1"), UcFruitInfo)
+                                    Assert.Equal(1, uc.DataGridView1.Rows.Count)
+                                    Press(form, "btnEdit")
+                                    For Each name As String In {"成果乙", "成果丙"}
+                                        Press(form, "btnAdd")
+                                        FillAll(form, uc, "txtAwardDate", "2019-01-01", "txtAwardDepartment", "教委", "txtRanking", "2")
+                                        Press(form, "btnSave")
+                                        FillAll(form, uc, "txtResultName", name)
+                                    Next
+                                    Press(form, "btnMoveUp")
+                                    ClickRow(uc.DataGridView1, 0)
+                                    Press(form, "btnDel")
+                                    Press(form, "btnSave")
+                                    Assert.Equal({"序号2的成果名称 不能为空", "序号3的成果名称 不能为空", "确认删除吗？"}, Messages)
+                                End Sub)
+                 Dim saved As Word.Table = Reopen().Bookmarks("成果").Range.Tables(1)
+                 Assert.Equal({"1|成果丙", "2|成果乙", "|"}, {3, 4, 5}.Select(Function(r) CellText(saved, r, 1) & "|" & CellText(saved, r, 3)))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TreatisesAreSavedAndReadBackInOrder()
+        ClearData()
+        OnUi(Sub()
+                 Dim app = OpenCopy("申请书.xml")
+                 RunDialog(app, Sub(form)
+                                    Dim uc = ShowSection(form, "3_2")
+                                    Press(form, "btnEdit")
+                                    For Each name As String In {"论文一", "论文二", "论文三"}
+                                        If name <> "论文一" Then Press(form, "btnAdd")
+                                        FillAll(form, uc, "txtTreatiseName", name, "txtPublishDate", "2018-06-01", "txtAuthor", "张三",
+                                                "txtRanking", "1", "txtIsAddressAuthor", If(name = "论文二", "#2", "#1"), "txtPublisher", "数学学报")
+                                    Next
+                                    Press(form, "btnSave")
+                                End Sub)
+                 Assert.Equal({"1|论文一|1", "2|论文二|2", "3|论文三|1"},
+                              Query("SELECT no, treatise_name, is_address_author FROM treatise_info WHERE doc_type='21' ORDER BY cast(no as int)").Select(Function(r) String.Join("|", r)))
+                 Dim table As Word.Table = Reopen().Bookmarks("论著").Range.Tables(1)
+                 Assert.Equal({"2", "2018-06-01", "论文二", "数学学报", "1", "否"}, Enumerable.Range(1, 6).Select(Function(c) CellText(table, 4, c)))
+
+                 RunDialog(app, Sub(form)
+                                    Dim uc = CType(ShowSection(form, "3_2"), UcTreatiseInfo)
+                                    Assert.Equal({"论文一", "论文二", "论文三"}, uc.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(1).Value))
+                                End Sub)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RecommendationListsStopAtTheirMaximum()
+        ClearData()
+        OnUi(Sub()
+                 Dim app = OpenCopy("推荐书.xml")
+                 RunDialog(app, Sub(form)
+                                    Dim fruits = ShowSection(form, "8_1")
+                                    Press(form, "btnEdit")
+                                    For i As Integer = 1 To 12
+                                        If i > 1 Then Press(form, "btnAdd")
+                                        FillAll(form, fruits, "txtAwardDate", "2019-01-01", "txtResultName", "成果" & i, "txtAwardDepartment", "教委", "txtRanking", "1")
+                                    Next
+                                    Assert.False(Button(form, "btnAdd").Enabled)
+                                    Press(form, "btnSave")
+                                    ShowSection(form, "8_2")
+                                    Press(form, "btnEdit")
+                                    For i As Integer = 2 To 10
+                                        Press(form, "btnAdd")
+                                    Next
+                                    Assert.False(Button(form, "btnAdd").Enabled)
+                                    Press(form, "btnEdit")
+                                    Assert.Equal({"已经达到最大12行！", "已经达到最大10行！"}, Messages)
+                                End Sub)
+                 Dim table As Word.Table = Reopen().Bookmarks("成果").Range.Tables(1)
+                 Assert.Equal("12|成果12", CellText(table, 14, 1) & "|" & CellText(table, 14, 3))
+             End Sub)
+    End Sub
 End Class

@@ -86,14 +86,14 @@ Public Class RecordSectionTests
                                     Press(form, "btnEdit")
                                     FillAll(form, uc, "txtSubNo", "20190001230005", "txtFilingDate", "2019-03-01", "txtSubName", "代数结构研究",
                                             "txtDiscName", "#11014", "txtRelatedDisc", "#14020", "txtTopic", "代数", "txtGroupPopu", "5", "txtUnder35", "2",
-                                            "txtStudyType", "#1", "txtApplyFund", "12.5", "txtElseSubsidy", "#0", "txtStartDate", "2019-04-01",
+                                            "txtStudyType", "#1", "txtApplyFund", "12.5", "txtElseSubsidy", "#2", "txtStartDate", "2019-04-01",
                                             "txtEndDate", "2021-03-31", "txtAbstract", "预计发表论文三篇。")
                                     Press(form, "btnSave")
                                     FillAll(form, uc, "txtSubNo", "20190001210005")
                                     Press(form, "btnSave")
                                     Assert.Equal({"课题编号中 基金类型不正确！"}, Messages)
                                 End Sub)
-                 Assert.Equal({"20190001210005|代数学|11014|声学|14020|1|12.5|0"},
+                 Assert.Equal({"20190001210005|代数学|11014|声学|14020|1|12.5|2"},
                               Query("SELECT subject_no, disc_name, disc_code, related_disc, related_disc_code, study_type, apply_fund, else_subsidy FROM proj_basicinfo WHERE doc_type='21'").Select(Function(r) String.Join("|", r)))
                  Dim doc As Word.Document = Reopen()
                  Dim brief As Word.Table = doc.Bookmarks("简表").Range.Tables(1)
