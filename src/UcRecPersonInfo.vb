@@ -1,251 +1,37 @@
-Imports System.Data.SQLite
-Imports Microsoft.Office.Interop.Word
-
 ''' <summary>
-''' 推荐人信息：pesonnel_info中personnel_type为3的人员，写入Word中“推荐人信息”书签处的表格
+''' 推荐人信息：pesonnel_info中personnel_type为3的人员（最多5人），写入Word中“推荐人信息”书签处表格的第3行起
 ''' </summary>
 Public Class UcRecPersonInfo
-    Implements IUserControl
-
-    ''' <summary>当前选中的行序号，各文本框改变时写回此行</summary>
-    Private selectedIndex As Integer
-    ''' <summary>从数据库加载时的行数</summary>
-    Private initRowsCount As Integer
-    ''' <summary>最大的序号</summary>
-    Private maxRowIndex As Integer
-    ''' <summary>表格中数据起始的行数</summary>
-    Private tableRowStart As Integer = 3
-    Private bookMarkRange As BookMarksRange
-    ''' <summary>推荐人的人员类型</summary>
-    Private Const personnelType As String = "3"
 
     Public Sub New()
         ' 此调用是设计器所必需的。
         InitializeComponent()
 
         ' 在 InitializeComponent() 调用之后添加任何初始化。
-        DataGridView1.DefaultCellStyle.SelectionBackColor = Color.White
-        DataGridView1.DefaultCellStyle.SelectionForeColor = Color.Black
-
-        bookMarkRange = New BookMarksRange("推荐人信息", Nothing)
-        init()
-        Me.Dock = DockStyle.Fill
+        Setup("推荐人信息", "3", 3, 1, 5, {"ranking", "name_simplified", "technical_title_name", "work_unit_name", "technical_title"})
     End Sub
 
-    '从数据库加载推荐人到列表中
-    Private Sub init()
-        DataGridView1.Rows.Clear()
-        selectedIndex = 0
-        Try
-            If DBHelper.OpenConn() Then
-                ' Grid columns: 0 number, 1 name, 2 title name, 3 work unit, 4 title code.
-                Dim sql As String = "SELECT ranking, name_simplified, technical_title, (SELECT name FROM code_info WHERE code=technical_title AND tag='technicalTitle') AS technical_title_name, work_unit_name FROM pesonnel_info WHERE doc_type=@docType AND personnel_type=@personnelType ORDER BY cast(ranking as int) asc"
-                Dim com As New SQLiteCommand(sql, DBHelper.GetConn())
-                com.Parameters.Add(New SQLiteParameter("@docType", g_docType))
-                com.Parameters.Add(New SQLiteParameter("@personnelType", personnelType))
-                Dim dataReader As SQLiteDataReader = com.ExecuteReader()
-                While (dataReader.Read())
-                    DataGridView1.Rows.Add(dataReader("ranking").ToString(), dataReader("name_simplified").ToString(), dataReader("technical_title_name").ToString(), dataReader("work_unit_name").ToString(), dataReader("technical_title").ToString())
-                End While
-                dataReader.Close()
-                DBHelper.CloseConn()
-            End If
-            DataGridView1_CellClick(Nothing, Nothing)
+    Protected Overrides ReadOnly Property Grid As DataGridView
+        Get
+            Return DataGridView1
+        End Get
+    End Property
 
-            initRowsCount = DataGridView1.Rows.Count
-            maxRowIndex = DataGridView1.Rows.Count
-        Catch ex As Exception
-            alertMsg(ex.Message, "提示")
-        End Try
-    End Sub
-
-    Public Sub Edit() Implements IUserControl.Edit
-        SetEnable(True)
-        _UCStateTables(_CurrentUCIndex) = _UCStateTables(_CurrentUCIndex).EditClick()
-
-        ' An empty list starts with one row to edit.
-        If DataGridView1.Rows.Count = 0 Then
-            _UCTables(_CurrentUCIndex).Add()
-            _UCStateTables(_CurrentUCIndex) = _UCStateTables(_CurrentUCIndex).AddClick()
-        End If
-    End Sub
-
-    Public Sub Cancel() Implements IUserControl.Cancel
-        SetEnable(False)
-        init()
-    End Sub
-
-    Public Function Save() As Boolean Implements IUserControl.Save
-        If Check() Then
-            InsertToWord()
-            Cancel()
-            Return True
-        Else
-            Return False
-        End If
-    End Function
-
-    Public Function Add() As Boolean Implements IUserControl.Add
-        maxRowIndex += 1
-        DataGridView1.Rows.Add(maxRowIndex, "")
-        DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.Rows.GetLastRow(DataGridViewElementStates.Visible)).Cells(0)
-
-        selectedIndex = DataGridView1.CurrentRow.Index
-        DataGridView1_CellClick(Nothing, Nothing)
-        Return True
-    End Function
-
-    Public Sub Del() Implements IUserControl.Del
-        DataGridView1.Rows.Remove(DataGridView1.Rows(selectedIndex))
-        If DataGridView1.Rows.Count > 0 Then
-            selectedIndex = DataGridView1.CurrentRow.Index
-        End If
-        DataGridView1_CellClick(Nothing, Nothing)
-    End Sub
-
-    Private Sub MoveRow(currentIndex As Integer, moveIndex As Integer)
-        Dim temp As String
-        ' Column 0 stays in place, so the numbers keep their order while the contents swap.
-        For i As Integer = 1 To DataGridView1.ColumnCount - 1
-            temp = DataGridView1.CurrentRow.Cells(i).Value
-            DataGridView1.CurrentRow.Cells(i).Value = DataGridView1.Rows(moveIndex).Cells(i).Value
-            DataGridView1.Rows(moveIndex).Cells(i).Value = temp
-        Next
-
-        DataGridView1.Rows(moveIndex).Selected = True
-        DataGridView1.CurrentCell = DataGridView1.Rows(moveIndex).Cells(0)
-        DataGridView1_CellClick(Nothing, Nothing)
-    End Sub
-
-    Public Sub MoveDown() Implements IUserControl.MoveDown
-        If selectedIndex = DataGridView1.Rows.GetLastRow(DataGridViewElementStates.Visible) Then
-            Exit Sub
-        End If
-        MoveRow(selectedIndex, selectedIndex + 1)
-    End Sub
-
-    Public Sub MoveUp() Implements IUserControl.MoveUp
-        If selectedIndex = 0 Then
-            Exit Sub
-        End If
-        MoveRow(selectedIndex, selectedIndex - 1)
-    End Sub
-
-    ''' <summary>
-    ''' 保存到数据库，并写入Word表格（从第3行起，序号重排为1..n）
-    ''' </summary>
-    Private Sub InsertToWord()
-        Try
-            Dim wordTable As Table = bookMarkRange.Table()
-            ' 清除现有的word表格
-            For i As Integer = tableRowStart To wordTable.Rows.Count
-                Dim wordRow As Row = wordTable.Rows(i)
-                For j As Integer = 1 To wordRow.Cells.Count
-                    wordRow.Cells(j).Range.Text = ""
-                Next
-            Next
-
-            If DBHelper.OpenConn() Then
-                Dim com As New SQLiteCommand("DELETE FROM pesonnel_info WHERE doc_type=@docType AND personnel_type=@personnelType", DBHelper.GetConn())
-                com.Parameters.Add(New SQLiteParameter("@docType", g_docType))
-                com.Parameters.Add(New SQLiteParameter("@personnelType", personnelType))
-                com.ExecuteNonQuery()
-
-                com = New SQLiteCommand("INSERT INTO pesonnel_info(ranking, name_simplified, technical_title, work_unit_name, personnel_type, doc_type) VALUES (@ranking, @name_simplified, @technical_title, @work_unit_name, @personnel_type, @doc_type)", DBHelper.GetConn())
-                With DataGridView1
-                    For i As Integer = 0 To .Rows.Count - 1
-                        com.Parameters.Clear()
-                        com.Parameters.Add(New SQLiteParameter("@ranking", i + 1))
-                        com.Parameters.Add(New SQLiteParameter("@name_simplified", .Rows(i).Cells(1).Value))
-                        ' The code in column 4 is stored, the name in column 2 goes to Word.
-                        com.Parameters.Add(New SQLiteParameter("@technical_title", .Rows(i).Cells(4).Value))
-                        com.Parameters.Add(New SQLiteParameter("@work_unit_name", .Rows(i).Cells(3).Value))
-                        com.Parameters.Add(New SQLiteParameter("@personnel_type", personnelType))
-                        com.Parameters.Add(New SQLiteParameter("@doc_type", g_docType))
-                        com.ExecuteNonQuery()
-
-                        wordTable.Cell(i + tableRowStart, 1).Range.Text = i + 1
-                        wordTable.Cell(i + tableRowStart, 2).Range.Text = .Rows(i).Cells(1).Value
-                        wordTable.Cell(i + tableRowStart, 3).Range.Text = .Rows(i).Cells(2).Value
-                        wordTable.Cell(i + tableRowStart, 4).Range.Text = .Rows(i).Cells(3).Value
-                    Next
-                End With
-                DBHelper.CloseConn()
-            End If
-        Catch ex As Exception
-            alertMsg(ex.Message, "提示")
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' 保存前验证
-    ''' </summary>
-    Private Function Check() As Boolean
-        For i As Integer = 0 To DataGridView1.Rows.Count - 1
-            Dim no As String = DataGridView1.Rows(i).Cells(0).Value
-            Dim name As String = DataGridView1.Rows(i).Cells(1).Value
-
-            If IsEmpty(name) Then
-                DataGridView1.Rows(i).Selected = True
-                DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells(1)
-                alertMsg("序号" & no & "的姓名 不能为空", "提示")
-                DataGridView1_CellClick(Nothing, Nothing)
-                txtNameSimplified.Focus()
-                Return False
-            End If
-        Next
-        Return True
-    End Function
-
-    ''' <summary>
-    ''' 设置控件是否可用
-    ''' </summary>
-    Private Sub SetEnable(enable As Boolean)
-        txtNameSimplified.Enabled = enable
-        txtTechnicalTitle.Enabled = enable
-        txtWorkUnit.Enabled = enable
-    End Sub
-
-    ''' <summary>
-    ''' 与列表各列对应的文本框，下标即列号；序号列没有文本框
-    ''' </summary>
-    Private Function Boxes() As TextBoxEx()
+    Protected Overrides Function Boxes() As TextBoxEx()
         Return {Nothing, txtNameSimplified, txtTechnicalTitle, txtWorkUnit, txtTechnicalTitleCode}
     End Function
 
-    Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If DataGridView1.Rows.Count > 0 Then
-            If DataGridView1.CurrentRow Is Nothing Then
-                DataGridView1.Rows(0).Selected = True
-                DataGridView1.CurrentCell = DataGridView1.Rows(0).Cells(0)
-            End If
-
-            ' Set before the boxes are filled, because each assignment writes back into this row.
-            selectedIndex = DataGridView1.CurrentRow.Index
-
-            For column As Integer = 1 To Boxes.Length - 1
-                Boxes()(column).Text = DataGridView1.Rows(selectedIndex).Cells(column).Value
-            Next
-        Else
-            For column As Integer = 1 To Boxes.Length - 1
-                Boxes()(column).Text = ""
-            Next
-        End If
-    End Sub
-
-    Public Function GetRowsCount() As Integer Implements IUserControl.GetRowsCount
-        Return initRowsCount
+    Protected Overrides Function RowError(ByVal row As DataGridViewRow, ByRef column As Integer) As String
+        column = 1
+        Return If(IsEmpty(row.Cells(1).Value), "姓名 不能为空", Nothing)
     End Function
 
-    ''' <summary>
-    ''' 文本改变后写回当前行对应的列
-    ''' </summary>
-    Private Sub txt_TextChanged(sender As Object, e As EventArgs) Handles txtNameSimplified.TextChanged, txtTechnicalTitle.TextChanged, txtWorkUnit.TextChanged, txtTechnicalTitleCode.TextChanged
-        If DataGridView1.Rows.Count = 0 Then
-            Exit Sub
-        End If
+    Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        ShowRow()
+    End Sub
 
-        DataGridView1.Rows(selectedIndex).Cells(Array.IndexOf(Boxes, sender)).Value = CType(sender, TextBoxEx).Text
+    Private Sub txt_TextChanged(sender As Object, e As EventArgs) Handles txtNameSimplified.TextChanged, txtTechnicalTitle.TextChanged, txtWorkUnit.TextChanged, txtTechnicalTitleCode.TextChanged
+        BoxChanged(sender)
     End Sub
 
     Private Sub txtNameSimplified_GotFocus(sender As Object, e As EventArgs) Handles txtNameSimplified.GotFocus

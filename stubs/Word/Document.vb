@@ -220,23 +220,11 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Sections
-        Private ReadOnly doc As _Document
+        Inherits OneBasedList(Of Section)
 
         Friend Sub New(doc As _Document)
-            Me.doc = doc
+            MyBase.New(doc.SectionList)
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return doc.SectionList.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(Index As Integer) As Section
-            Get
-                Return doc.SectionList(Index - 1)
-            End Get
-        End Property
     End Class
 
     Public Class Section
@@ -335,10 +323,11 @@ Namespace Microsoft.Office.Interop.Word
         End Sub
     End Class
 
-    Public Class Tables
-        Private ReadOnly list As IList(Of Table)
+    ''' <summary>Word's collections count from 1.</summary>
+    Public Class OneBasedList(Of T)
+        Private ReadOnly list As IList(Of T)
 
-        Friend Sub New(list As IList(Of Table))
+        Friend Sub New(list As IList(Of T))
             Me.list = list
         End Sub
 
@@ -348,11 +337,19 @@ Namespace Microsoft.Office.Interop.Word
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(Index As Integer) As Table
+        Default Public ReadOnly Property Item(Index As Integer) As T
             Get
                 Return list(Index - 1)
             End Get
         End Property
+    End Class
+
+    Public Class Tables
+        Inherits OneBasedList(Of Table)
+
+        Friend Sub New(list As IList(Of Table))
+            MyBase.New(list)
+        End Sub
     End Class
 
     Public Class Table
@@ -375,23 +372,11 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Rows
-        Private ReadOnly grid As List(Of List(Of Cell))
+        Inherits OneBasedList(Of Row)
 
         Friend Sub New(grid As List(Of List(Of Cell)))
-            Me.grid = grid
+            MyBase.New(grid.Select(Function(r) New Row(r)).ToList())
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return grid.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(Index As Integer) As Row
-            Get
-                Return New Row(grid(Index - 1))
-            End Get
-        End Property
     End Class
 
     Public Class Row
@@ -403,23 +388,11 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Cells
-        Private ReadOnly list As List(Of Cell)
+        Inherits OneBasedList(Of Cell)
 
         Friend Sub New(list As List(Of Cell))
-            Me.list = list
+            MyBase.New(list)
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return list.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(Index As Integer) As Cell
-            Get
-                Return list(Index - 1)
-            End Get
-        End Property
     End Class
 
     Public Class Cell
