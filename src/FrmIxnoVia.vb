@@ -217,9 +217,9 @@ Public Class FrmIxnoVia
     End Sub
 
     Private Sub tvCode_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvCode.AfterSelect
-        ' Only a pick by the user counts. Clearing the list (on save, on focus, on query) can move the
-        ' selection from code, which arrives with Action Unknown and must not overwrite the field.
-        If e.Action = TreeViewAction.Unknown Then Exit Sub
+        ' Only a pick in the focused list counts. Clearing the list (on save, on focus, on query) can
+        ' move the selection from code, and that must not overwrite the field.
+        If Not tvCode.Focused Then Exit Sub
         If Not tvCode.CheckBoxes Then
             ' In single-choice mode, with CheckBoxes off, a node with a non-empty Tag copies its
             ' Tag to selectedCtrl and its Name to selectedCtrl2.

@@ -237,9 +237,9 @@ Public Class FrmIxnoVia_basic
 
     '代码单选节点检测  
     Private Sub tvCode_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvCode.AfterSelect
-        ' Only a pick by the user counts. Clearing the list (on save, on focus, on query) can move the
-        ' selection from code, which arrives with Action Unknown and must not overwrite the field.
-        If e.Action = TreeViewAction.Unknown Then Exit Sub
+        ' Only a pick in the focused list counts. Clearing the list (on save, on focus, on query) can
+        ' move the selection from code, and that must not overwrite the field.
+        If Not tvCode.Focused Then Exit Sub
         ' In single-pick mode the node's Tag goes to selectedCtrl and its Name to selectedCtrl2.
         ' Nodes with an empty Tag change nothing.
         If tvCode.CheckBoxes = False Then

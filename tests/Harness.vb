@@ -145,11 +145,12 @@ Module FormActions
         Button(form, name).PerformClick()
     End Sub
 
-    ''' <summary>聚焦代码栏，再用鼠标在左下角代码树中点击代码为code的节点</summary>
+    ''' <summary>聚焦代码栏，再用鼠标在左下角代码树中点击代码为code的节点（点击先使代码树获得焦点）</summary>
     Public Sub PickCode(ByVal form As Form, ByVal box As Control, ByVal code As String)
         box.Focus()
         Dim tv As TreeView = CType(form.Controls.Find("tvCode", True)(0), TreeView)
         Dim node As TreeNode = tv.Nodes.Find(code, True).First()
+        tv.Focus()
         node.EnsureVisible()
         Dim click As New MouseEventArgs(MouseButtons.Left, 1, node.Bounds.X + 2, node.Bounds.Y + node.Bounds.Height \ 2, 0)
         For Each name As String In {"OnMouseDown", "OnMouseUp"}
