@@ -58,6 +58,7 @@ Namespace Microsoft.Office.Interop.Word
                 Throw New COMException("The password is incorrect.")
             End If
             _ProtectionType = WdProtectionType.wdNoProtection
+            passwordHash = ""
         End Sub
 
         Private Shared Function Hash(password As String) As String
