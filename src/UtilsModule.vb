@@ -442,10 +442,13 @@ Friend Module UtilsModule
 #Region "关闭窗口逻辑检查"
     Public Sub CheckCloseForm(e As FormClosingEventArgs, pnlContent As Panel, tvContent As TreeView)
         ' Only two levels are scanned: top nodes and their direct children. A top node with
-        ' children is judged by its children only, never by itself.
+        ' children is judged by itself first, then by its children.
         For Each BlockNode As TreeNode In tvContent.Nodes
             If Not IsEmpty(BlockNode.Tag) Then
                 If BlockNode.Nodes.Count > 0 Then
+                    If DoCheckCloseForm(CStr(BlockNode.Tag), pnlContent, tvContent, BlockNode, e) Then
+                        Return
+                    End If
                     For Each SubNode As TreeNode In BlockNode.Nodes
                         If Not IsEmpty(SubNode.Tag) Then
                             ' The first control that cannot exit stops the scan, so the user sees

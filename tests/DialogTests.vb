@@ -63,25 +63,27 @@ Public Class DialogTests
              End Sub)
     End Sub
 
-    <Fact>
-    Public Sub ClosingWhileEditingIsRefusedUntilCancelled()
+    <Theory>
+    <InlineData("推荐书.xml", "8_1", GetType(UcFruitInfo), "1、研究及教学工作获奖情况")>
+    <InlineData("申请书.xml", "9", GetType(UcRecPersonInfo), "十、推荐人信息")>
+    Public Sub ClosingWhileEditingIsRefusedUntilCancelled(ByVal document As String, ByVal tag As String, ByVal section As Type, ByVal title As String)
         ClearData()
         OnUi(Sub()
-                 RunDialog(OpenCopy("推荐书.xml"), Sub(form)
-                                                   ShowSection(form, "8_1")
+                 RunDialog(OpenCopy(document), Sub(form)
+                                                   ShowSection(form, tag)
                                                    Press(form, "btnEdit")
                                                    ShowSection(form, "2")
                                                    Press(form, "btnExit")
                                                    form.Close()
                                                    Assert.Same(form, g_form)
-                                                   Assert.IsType(Of UcFruitInfo)(form.Controls.Find("pnlContent", True)(0).Controls(0))
+                                                   Assert.IsType(section, form.Controls.Find("pnlContent", True)(0).Controls(0))
                                                    Assert.Equal("取消", Button(form, "btnEdit").Text)
                                                    Press(form, "btnEdit")
                                                    Press(form, "btnExit")
                                                    Assert.Null(g_form)
                                                End Sub)
                  Assert.Equal(2, Messages.Count)
-                 Assert.All(Messages, Sub(m) Assert.StartsWith("《1、研究及教学工作获奖情况》正在编辑中，请保存后再进行窗体关闭。", m))
+                 Assert.All(Messages, Sub(m) Assert.StartsWith("《" & title & "》正在编辑中，请保存后再进行窗体关闭。", m))
              End Sub)
     End Sub
 
