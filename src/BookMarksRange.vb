@@ -56,7 +56,7 @@ Partial Public Class BookMarksRange
 
             ' Delete Bookmark empty content
             If startPos < endPos Then
-                CType(app.ActiveDocument, Word._Document).Range(endPos).Delete()
+                CType(app.ActiveDocument, Word._Document).Range(startPos, endPos).Delete()
                 app.Selection.ClearFormatting()
             End If
 

@@ -27,8 +27,8 @@ Module Des3
         tdsp.Mode = CipherMode.CBC
         tdsp.Padding = PaddingMode.PKCS7
         Dim cs As CryptoStream = New CryptoStream(ms, tdsp.CreateDecryptor(key, iv), CryptoStreamMode.Read)
-        Dim result As Byte() = New Byte(data.Length) {}
-        cs.Read(result, 0, result.Length)
-        Return result
+        Dim result As MemoryStream = New MemoryStream()
+        cs.CopyTo(result)
+        Return result.ToArray()
     End Function
 End Module

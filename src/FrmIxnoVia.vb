@@ -329,16 +329,19 @@ Public Class FrmIxnoVia
         Dim graphica As System.Drawing.Graphics = pnlHint.CreateGraphics
         Dim pai As PaintEventArgs = New PaintEventArgs(graphica, pnlHint.DisplayRectangle)
         ControlPaint.DrawBorder(pai.Graphics, pnlHint.DisplayRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        graphica.Dispose()
 
         pnlContent.Refresh()
         Dim graphica2 As System.Drawing.Graphics = pnlContent.CreateGraphics
         Dim pai2 As PaintEventArgs = New PaintEventArgs(graphica2, pnlContent.ClientRectangle)
         ControlPaint.DrawBorder(pai2.Graphics, pnlContent.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        graphica2.Dispose()
 
         pnlButton.Refresh()
         Dim graphica3 As System.Drawing.Graphics = pnlButton.CreateGraphics
         Dim pai3 As PaintEventArgs = New PaintEventArgs(graphica3, pnlButton.ClientRectangle)
         ControlPaint.DrawBorder(pai3.Graphics, pnlButton.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        graphica3.Dispose()
     End Sub
 
     ''' <summary>
@@ -349,6 +352,7 @@ Public Class FrmIxnoVia
         Dim graphica As System.Drawing.Graphics = pnlLeftTree.CreateGraphics
         Dim pai As PaintEventArgs = New PaintEventArgs(graphica, pnlLeftTree.ClientRectangle)
         ControlPaint.DrawBorder(pai.Graphics, pnlLeftTree.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        graphica.Dispose()
     End Sub
 
     Private Sub scRight_SplitterMoved(ByVal sender As Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles scRight.SplitterMoved
@@ -356,6 +360,7 @@ Public Class FrmIxnoVia
         Dim graphica As System.Drawing.Graphics = pnlContent.CreateGraphics
         Dim pai As PaintEventArgs = New PaintEventArgs(graphica, pnlContent.ClientRectangle)
         ControlPaint.DrawBorder(pai.Graphics, pnlContent.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        graphica.Dispose()
     End Sub
 
     ''' <summary>

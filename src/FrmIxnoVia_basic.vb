@@ -363,16 +363,19 @@ Public Class FrmIxnoVia_basic
         Dim pe2 As System.Windows.Forms.PaintEventArgs
         pe2 = New System.Windows.Forms.PaintEventArgs(Me.pnlHint.CreateGraphics(), Me.pnlHint.DisplayRectangle)
         ControlPaint.DrawBorder(pe2.Graphics, Me.pnlHint.DisplayRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        pe2.Graphics.Dispose()
 
         Me.pnlContent.Refresh()
         Dim pe As System.Windows.Forms.PaintEventArgs
         pe = New System.Windows.Forms.PaintEventArgs(Me.pnlContent.CreateGraphics(), Me.pnlContent.ClientRectangle)
         ControlPaint.DrawBorder(pe.Graphics, Me.pnlContent.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        pe.Graphics.Dispose()
 
         Me.pnlButton.Refresh()
         Dim pe4 As System.Windows.Forms.PaintEventArgs
         pe4 = New System.Windows.Forms.PaintEventArgs(Me.pnlButton.CreateGraphics(), Me.pnlButton.ClientRectangle)
         ControlPaint.DrawBorder(pe4.Graphics, Me.pnlButton.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        pe4.Graphics.Dispose()
 
     End Sub
 
@@ -382,6 +385,7 @@ Public Class FrmIxnoVia_basic
         Dim pe3 As System.Windows.Forms.PaintEventArgs
         pe3 = New System.Windows.Forms.PaintEventArgs(Me.pnlLeftTree.CreateGraphics(), Me.pnlLeftTree.ClientRectangle)
         ControlPaint.DrawBorder(pe3.Graphics, Me.pnlLeftTree.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        pe3.Graphics.Dispose()
     End Sub
 
     '右边内容控件宽度变化的时候 画边框
@@ -390,6 +394,7 @@ Public Class FrmIxnoVia_basic
         Dim pe3 As System.Windows.Forms.PaintEventArgs
         pe3 = New System.Windows.Forms.PaintEventArgs(Me.pnlContent.CreateGraphics(), Me.pnlContent.ClientRectangle)
         ControlPaint.DrawBorder(pe3.Graphics, Me.pnlContent.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        pe3.Graphics.Dispose()
     End Sub
 
     '图片上面的文字背景调节

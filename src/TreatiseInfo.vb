@@ -94,13 +94,14 @@ Public Class TreatiseInfo
     ''' </summary>
     Function GetBeanByWord(ByRef checkInfoList As List(Of String), ByVal docType As String) As List(Of TreatiseInfo)
         Dim rtnList As New List(Of TreatiseInfo)
+        Dim objectReader As SQLiteDataReader = Nothing
         Try
             If DBHelper.OpenConn Then
                 Dim strSearch = "select * from treatise_info where doc_type=@docType"
                 Dim sqlComm = New SQLiteCommand(strSearch, DBHelper.GetConn)
                 ' docType is bound as a parameter, so its text is never spliced into the SQL.
                 sqlComm.Parameters.Add(New SQLiteParameter("@docType", docType))
-                Dim objectReader As SQLiteDataReader = sqlComm.ExecuteReader()
+                objectReader = sqlComm.ExecuteReader()
                 Dim bean As TreatiseInfo
                 While objectReader.Read
                     bean = New TreatiseInfo
@@ -117,12 +118,12 @@ Public Class TreatiseInfo
                     ' the rows read so far.
                     rtnList.Add(bean)
                 End While
-                objectReader.Close()
             End If
         Catch ex As Exception
             alertMsg(ex.Message, "提示")
         Finally
             ' Runs on every path, including when OpenConn returned False.
+            If objectReader IsNot Nothing Then objectReader.Close()
             DBHelper.CloseConn()
         End Try
         Return rtnList

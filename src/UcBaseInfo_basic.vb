@@ -209,7 +209,7 @@ Public Class UcBaseInfo_basic
 
     ''' <summary>
     ''' Check runs first, so nothing is written to Word or the database unless every field passes.
-    ''' After the write, Cancel disables the controls and reloads them through init, so the form
+    ''' After a successful write, Cancel disables the controls and reloads them through init, so the form
     ''' then shows what was stored.
     ''' </summary>
     Public Function Save() As Boolean Implements IUserControl.Save
@@ -217,7 +217,9 @@ Public Class UcBaseInfo_basic
             Return False
         End If
 
-        InsertToWord()
+        If Not InsertToWord() Then
+            Return False
+        End If
         Cancel()
 
         Return True
@@ -299,7 +301,7 @@ Public Class UcBaseInfo_basic
     ''' Writes the form into the Word document and then replaces the database row. The table cell
     ''' positions below are fixed to the template's layout.
     ''' </summary>
-    Private Sub InsertToWord()
+    Private Function InsertToWord() As Boolean
         ' Restores right alignment on a numeric box that is still left-aligned from editing,
         ' before its text is read.
         doTextAlignIsRight(Nothing)
@@ -331,8 +333,10 @@ Public Class UcBaseInfo_basic
         Me.wordTable.Cell(20, 1).Range.Text = Me.txtAbstract.Text
 
         ' Deleting every row for this doc_type before inserting keeps one row per fund type, which
-        ' init's read loop relies on.
+        ' init's read loop relies on. Both run in one transaction, so a failed insert keeps the old row.
+        Dim transaction As SQLite.SQLiteTransaction = Nothing
         If OpenConn() Then
+            transaction = GetConn.BeginTransaction()
             ' 删除该类型基金的基本信息
             Dim deleteSQL As String = "delete from proj_basicinfo where doc_type=@docType"
             Dim p_docType As New SQLite.SQLiteParameter("@docType", g_docType)
@@ -340,7 +344,6 @@ Public Class UcBaseInfo_basic
             Dim deleteSQLitecommand As New SQLite.SQLiteCommand(deleteSQL, GetConn)
             deleteSQLitecommand.Parameters.Add(p_docType)
             deleteSQLitecommand.ExecuteNonQuery()
-            CloseConn()
         End If
 
         Try
@@ -390,12 +393,17 @@ Public Class UcBaseInfo_basic
                 insertSQLitecommand.Parameters.Add(p_docType)
 
                 insertSQLitecommand.ExecuteNonQuery()
-                CloseConn()
+                transaction.Commit()
             End If
         Catch ex As Exception
             alertMsg(ex.Message, "提示")
+            Return False
+        Finally
+            ' Closing without a commit rolls the delete back.
+            CloseConn()
         End Try
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' Tracks the numeric box that last took focus. When focus moves to a different control, or obj

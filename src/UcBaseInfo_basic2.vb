@@ -98,8 +98,7 @@ Public Class UcBaseInfo_basic2
     End Function
 
     Public Function Save() As Boolean Implements IUserControl.Save
-        If Check() Then
-            InsertToWord()
+        If Check() AndAlso InsertToWord() Then
             '保存后处理
             Cancel()
             Return True
@@ -108,13 +107,14 @@ Public Class UcBaseInfo_basic2
     End Function
 
     Private Sub init()
+        Dim reader As SQLiteDataReader = Nothing
         Try
             If DBHelper.OpenConn() Then
                 Dim sqlString = "SELECT subject_no, filing_date, candidate, disc_name, disc_code, related_disc, related_disc_code FROM proj_basicinfo where doc_type=@docType"
                 Dim docTypeParam As New SQLiteParameter("@docType", g_docType)
                 Dim sqlCom As SQLiteCommand = New SQLiteCommand(sqlString, DBHelper.GetConn)
                 sqlCom.Parameters.Add(docTypeParam)
-                Dim reader As SQLiteDataReader = sqlCom.ExecuteReader()
+                reader = sqlCom.ExecuteReader()
                 '从数据库查询结果
                 While reader.Read()
                     txtSubjectNo.Text = reader("subject_no").ToString
@@ -125,16 +125,17 @@ Public Class UcBaseInfo_basic2
                     txtRelatedDisc.Text = reader("related_disc").ToString
                     txtRelatedDiscCode.Text = reader("related_disc_code").ToString
                 End While
-                reader.Close()
-                DBHelper.CloseConn()
             End If
         Catch ex As Exception
             ' The error is shown and not rethrown, so the boxes keep whatever they held before.
             alertMsg(ex.Message, "提示")
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            DBHelper.CloseConn()
         End Try
     End Sub
 
-    Private Sub InsertToWord()
+    Private Function InsertToWord() As Boolean
         '所有的文本框恢复, 保证修改页面后, 原先的文本框恢复
         doTextAlignIsRight(Nothing)
         InputDocByBookmark("课题编号", txtSubjectNo.Text)
@@ -150,12 +151,13 @@ Public Class UcBaseInfo_basic2
         table.Cell(13, 2).Range.Text = txtRelatedDisc.Text
         table.Cell(13, 4).Range.Text = txtRelatedDiscCode.Text
         '数据库操作
+        Dim reader As SQLiteDataReader = Nothing
         Try
             If DBHelper.OpenConn() Then
                 Dim sqlText = "select * from proj_basicinfo where doc_type=@docType"
                 Dim sqlCom = New SQLiteCommand(sqlText, DBHelper.GetConn)
                 sqlCom.Parameters.Add(New SQLiteParameter("@docType", g_docType))
-                Dim reader = sqlCom.ExecuteReader
+                reader = sqlCom.ExecuteReader
                 ' There is one row per doc_type. A row is inserted when none exists; otherwise
                 ' every row with that doc_type is updated.
                 If Not reader.Read Then
@@ -185,17 +187,19 @@ Public Class UcBaseInfo_basic2
                     sqlCom2.Parameters.Add(New SQLiteParameter("@doc_type", g_docType))
                     sqlCom2.ExecuteNonQuery()
                 End If
-                ' A reader left open keeps the closed connection's lock on the file.
-                reader.Close()
-                DBHelper.CloseConn()
             End If
         Catch ex As Exception
             ' The Word bookmarks and cells are already written at this point. A database failure
-            ' only shows a message, and Save still returns True.
+            ' shows a message, and Save returns False and keeps the edits.
             alertMsg(ex.Message, "提示")
+            Return False
+        Finally
+            ' A reader left open keeps the closed connection's lock on the file.
+            If reader IsNot Nothing Then reader.Close()
+            DBHelper.CloseConn()
         End Try
-
-    End Sub
+        Return True
+    End Function
 
     Private selCtrl As TextBox
     Private Sub doTextAlignIsRight(obj As Object)

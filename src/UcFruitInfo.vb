@@ -52,7 +52,8 @@ Public Class UcFruitInfo
         Try
             Dim nTable As Word.Table = range.Table
             ' Rows before tableRowStart are never read, and rows whose first cell is empty are
-            ' skipped. If reading fails partway, the grid keeps the rows already added.
+            ' skipped. If reading fails partway, the error is shown and the grid keeps the rows
+            ' already added.
             For i As Integer = tableRowStart To nTable.Rows.Count
                 Dim cellValue As String = filterWordTableText(nTable.Cell(i, 1).Range.Text)
                 If (Not IsEmpty(cellValue)) Then
@@ -78,6 +79,7 @@ Public Class UcFruitInfo
             ' sequence column can skip numbers until the next reload.
             maxRowIndex = DataGridView1.Rows.Count
         Catch ex As Exception
+            alertMsg(ex.Message, "提示")
         End Try
 
     End Sub
@@ -211,6 +213,12 @@ Public Class UcFruitInfo
     ''' <summary>检查数据列表中的数据是否可用</summary>
     Private Function Check()
         Dim i As Integer
+        ' Every row needs a row of the Word table to go into, or InsertToWord would fail halfway.
+        Dim tableRows As Integer = range.Table.Rows.Count - tableRowStart + 1
+        If Me.DataGridView1.Rows.Count > tableRows Then
+            alertMsg("已经达到最大" & tableRows & "行！", "提示")
+            Return False
+        End If
 
         ' Checks stop at the first failing row and field, in this order: name, department, date,
         ' ranking. Award level is not checked. The failing row is selected, its values are

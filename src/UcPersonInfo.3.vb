@@ -303,12 +303,11 @@ Partial Public Class UcPersonInfo
     End Function
 
     ''' <summary>
-    ''' Returns True whenever Check passes. InsertToWord shows its own errors and does not report
-    ''' failure back.
+    ''' Returns True when Check passes and InsertToWord succeeds. InsertToWord shows its own errors
+    ''' and returns False on one, and the edits stay.
     ''' </summary>
     Public Function Save() As Boolean Implements IUserControl.Save
-        If Check() Then
-            InsertToWord()
+        If Check() AndAlso InsertToWord() Then
             ' Cancel disables the fields and reloads from the database, so the panel then shows
             ' what was actually stored.
             Cancel()
@@ -318,7 +317,7 @@ Partial Public Class UcPersonInfo
         End If
     End Function
 
-    Private Sub InsertToWord()
+    Private Function InsertToWord() As Boolean
         Try
             If DBHelper.OpenConn Then
                 ' Delete then insert keeps one applicant row (type 1) per doc_type. Saving twice
@@ -468,10 +467,12 @@ Partial Public Class UcPersonInfo
             End If
         Catch ex As Exception
             alertMsg(ex.Message, "提示")
+            Return False
         Finally
             DBHelper.CloseConn()
         End Try
-    End Sub
+        Return True
+    End Function
 
     Private Sub SetEnable(ByVal enbale As Boolean)
         SetCtrlEnabled(TableLayoutPanel1, enbale)

@@ -360,11 +360,14 @@ Partial Public Class UcPersonInfo
     ''' </summary>
     Private Sub txtTaskTime_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTaskTime.LostFocus
         Dim textBox As TextBoxEx = CType(sender, TextBoxEx)
+        Dim value As Decimal
         ' Empty text is left alone, so the field may stay blank here.
         If IsEmpty(textBox.Text) = False Then
-            ' The text must parse as a Decimal in the current culture, otherwise Decimal.Parse
-            ' throws.
-            If Decimal.Parse(textBox.Text) > 12 Then
+            ' Text that is no Decimal in the current culture, such as a lone "." or pasted
+            ' letters, is cleared, so the check on saving asks for the field again.
+            If Not Decimal.TryParse(textBox.Text, value) Then
+                textBox.Text = ""
+            ElseIf Decimal.Parse(textBox.Text) > 12 Then
                 textBox.Text = "12"
             ElseIf Decimal.Parse(textBox.Text) < 1 Then
                 textBox.Text = "1"

@@ -91,8 +91,7 @@ Public MustInherit Class UcPersonnelList
     End Sub
 
     Public Function Save() As Boolean Implements IUserControl.Save
-        If Check() Then
-            InsertToWord()
+        If Check() AndAlso InsertToWord() Then
             Cancel()
             Return True
         Else
@@ -149,7 +148,7 @@ Public MustInherit Class UcPersonnelList
     ''' <summary>
     ''' 保存到数据库，并写入Word表格（序号按列表顺序从firstNumber起重排）
     ''' </summary>
-    Private Sub InsertToWord()
+    Private Function InsertToWord() As Boolean
         Try
             Dim wordTable As Table = bookMarkRange.Table()
             ' 清除现有的word表格
@@ -190,8 +189,10 @@ Public MustInherit Class UcPersonnelList
             End If
         Catch ex As Exception
             alertMsg(ex.Message, "提示")
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' 保存前验证：第一个不能保存的行被选中，显示原因并聚焦对应的文本框

@@ -102,8 +102,7 @@ Public Class UcTreatiseInfo
     Public Function Save() As Boolean Implements IUserControl.Save
         ' Check stops at the first empty or invalid field, so nothing is deleted or written unless
         ' every row passes.
-        If CBool(Check()) Then
-            InsertToWord()
+        If CBool(Check()) AndAlso InsertToWord() Then
             ' Reloads the saved rows and disables the fields again.
             Cancel()
             Return True
@@ -164,7 +163,7 @@ Public Class UcTreatiseInfo
         MoveRow(selectedIndex, selectedIndex - 1)
     End Sub
 
-    Private Sub InsertToWord()
+    Private Function InsertToWord() As Boolean
         Try
             If DBHelper.OpenConn() Then
                 ' All stored rows for this document type are removed first. They are then
@@ -193,6 +192,7 @@ Public Class UcTreatiseInfo
                 Dim com As New SQLiteCommand(sql, DBHelper.GetConn())
                 With DataGridView1
                     For i As Integer = 0 To .Rows.Count - 1
+                        com.Parameters.Clear()
 
                         ' Numbers are saved as 1..n in grid order, so the grid's displayed numbers
                         ' are replaced.
@@ -208,8 +208,8 @@ Public Class UcTreatiseInfo
 
                         com.ExecuteNonQuery()
 
-                        ' Assumes the Word table already has at least tableRowStart + row count -
-                        ' 1 rows.
+                        ' Check has made sure the Word table has at least tableRowStart + row count
+                        ' - 1 rows.
                         wordTable.Rows(i + tableRowStart).Cells(1).Range.Text = i + 1
                         ' Word column order: 1 number, 2 date, 3 name, 4 publisher, 5 ranking, 6
                         ' corresponding-author name. The author column is not written to Word.
@@ -223,15 +223,24 @@ Public Class UcTreatiseInfo
                 DBHelper.CloseConn()
             End If
         Catch ex As Exception
+            ' The grid keeps the edits, so the user can save again.
             alertMsg(ex.Message, "提示")
+            Return False
         End Try
-     End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' 保存前验证
     ''' </summary>
     Private Function Check()
         Dim i As Integer
+        ' Every row needs a row of the Word table to go into.
+        Dim tableRows As Integer = bookMarkRange.Table().Rows.Count - tableRowStart + 1
+        If DataGridView1.Rows.Count > tableRows Then
+            alertMsg("已经达到最大" & tableRows & "行！", "提示")
+            Return False
+        End If
         For i = 0 To DataGridView1.Rows.Count - 1
 
             ' Validation runs in grid order. The first failing row is selected and loaded into the
@@ -275,7 +284,7 @@ Public Class UcTreatiseInfo
 
             If IsEmpty(ranking) Then
                 DataGridView1.Rows(i).Selected = True
-                DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells(2)
+                DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells(4)
                 alertMsg("序号" & no & "的本人排名 不能为空", "提示")
                 DataGridView1_CellClick(Nothing, Nothing)
                 txtRanking.Focus()
@@ -284,7 +293,7 @@ Public Class UcTreatiseInfo
 
             If IsEmpty(is_address_author) Then
                 DataGridView1.Rows(i).Selected = True
-                DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells(2)
+                DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells(5)
                 alertMsg("序号" & no & "的是否通讯录作者 不能为空", "提示")
                 DataGridView1_CellClick(Nothing, Nothing)
                 txtIsAddressAuthor.Focus()

@@ -224,12 +224,12 @@ Friend Module UtilsModule
                 End If
             End While
             dataReader.Close()
-            tv.EndUpdate()
         Catch ex As Exception
             ' Errors are shown, not rethrown, and the tree keeps whatever nodes were added before
             ' the failure.
             MsgBox(ex.Message, 0 + 0, "提示")
         Finally
+            tv.EndUpdate()
             DBHelper.CloseConn()
         End Try
     End Sub
@@ -407,9 +407,9 @@ Friend Module UtilsModule
                     If txtThis.Text.Trim.IndexOf(".") > -1 Then
                         e.Handled = True
                     End If
-                ElseIf Not abs And e.KeyChar = "-" And txtThis.SelectionStart = 0 Then
+                ElseIf Not abs And e.KeyChar = "-" And txtThis.SelectionStart = 0 And (txtThis.SelectionLength > 0 Or Not txtThis.Text.StartsWith("-")) Then
                     ' abs = False (the default) allows a minus sign only with the caret at
-                    ' position 0. abs = True blocks it.
+                    ' position 0, and not in front of another one. abs = True blocks it.
                     e.Handled = False
                 Else
                     e.Handled = True

@@ -84,9 +84,10 @@ Partial Public Class UcBeRecPersonInfo
         sqlreader.Close()
       End If
     Catch ex As Exception
+      alertMsg(ex.Message, "提示")
     Finally
-      ' Runs on every path, including when OpenConn returned False. The empty Catch above means a
-      ' load error shows no message and leaves the fields as they were.
+      ' Runs on every path, including when OpenConn returned False. A load error is shown and
+      ' leaves the fields as they were.
       DbHelper.CloseConn()
     End Try
   End Sub
@@ -277,10 +278,8 @@ Partial Public Class UcBeRecPersonInfo
   ''' 保存数据
   ''' </summary>
   Public Function Save() As Boolean Implements IUserControl.Save
-    ' InsertToWord reports its own errors and returns nothing, so True here means only that
-    ' validation passed.
-    If Check() Then
-      InsertToWord()
+    ' InsertToWord reports its own errors and returns False on one, and the edits stay.
+    If Check() AndAlso InsertToWord() Then
       ' Disables the controls and reloads what was stored.
       Cancel()
       Return True
@@ -292,7 +291,7 @@ Partial Public Class UcBeRecPersonInfo
   ''' <summary>
   ''' 把页面数据设置到数据库及Word的书签和表格中
   ''' </summary>
-  Private Sub InsertToWord()
+  Private Function InsertToWord() As Boolean
     Try
       If (DbHelper.OpenConn()) Then
         '页面点击保存时，先将目前数据库中的此记录删除，再重新插入
@@ -388,10 +387,12 @@ Partial Public Class UcBeRecPersonInfo
     Catch ex As Exception
       ' Any database or Word error is shown to the user and not rethrown.
       alertMsg(ex.Message, "提示")
+      Return False
     Finally
       DbHelper.CloseConn()
     End Try
-  End Sub
+    Return True
+  End Function
 
   ''' <summary>
   ''' 把页面上所有控件设置是否可编辑
