@@ -132,6 +132,40 @@ Public Class ListSectionTests
     End Sub
 
     <Fact>
+    Public Sub ListsLongerThanTheirDocumentTableAreNotSaved()
+        ClearData()
+        OnUi(Sub()
+                 Dim app = OpenCopy("申请书.xml")
+                 ' A document whose 成果 and 论著 tables hold one data row each.
+                 Dim xml = System.Xml.Linq.XDocument.Load(CopyPath)
+                 For Each table In xml...<table>.Where(Function(t) t.@bookmark = "成果" OrElse t.@bookmark = "论著")
+                     table.Elements("row").Skip(3).Remove()
+                 Next
+                 xml.Save(CopyPath)
+                 app.Documents.Open(CopyPath)
+                 RunDialog(app, Sub(form)
+                                    For Each section In {
+                                            ({"3_1", "txtAwardDate", "2019-01-01", "txtResultName", "成果", "txtAwardDepartment", "教委", "txtRanking", "1"}),
+                                            ({"3_2", "txtTreatiseName", "论文", "txtPublishDate", "2018-06-01", "txtIsAddressAuthor", "#1", "txtPublisher", "数学学报", "txtRanking", "1"})}
+                                        Dim uc = ShowSection(form, section(0))
+                                        Press(form, "btnEdit")
+                                        For i As Integer = 1 To 2
+                                            If i > 1 Then Press(form, "btnAdd")
+                                            FillAll(form, uc, section.Skip(1).ToArray())
+                                        Next
+                                        Press(form, "btnSave")
+                                        Assert.Equal("取消", Button(form, "btnEdit").Text)
+                                        Press(form, "btnEdit")
+                                    Next
+                                    Assert.Equal({"已经达到最大1行！", "已经达到最大1行！"}, Messages)
+                                End Sub)
+                 Assert.Empty(Query("SELECT no FROM treatise_info"))
+                 Dim doc As Word.Document = Reopen()
+                 Assert.Equal({"", ""}, {"成果", "论著"}.Select(Function(b) CellText(doc.Bookmarks(b).Range.Tables(1), 3, 3)))
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RecommendationListsStopAtTheirMaximum()
         ClearData()
         OnUi(Sub()

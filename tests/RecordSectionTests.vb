@@ -25,6 +25,8 @@ Public Class RecordSectionTests
                                     Dim uc = CType(ShowSection(form, "1_1"), UcPersonInfo)
                                     Press(form, "btnEdit")
                                     FillAll(form, uc, applicant)
+                                    FillAll(form, uc, "txtTaskTime", ".", "txtDivide", "负责人")
+                                    Assert.Equal("", uc.txtTaskTime.Text)
                                     FillAll(form, uc, "txtDivide", "负责人", "txtTaskTime", "10", "txtNameSimplified", "")
                                     Press(form, "btnSave")
                                     FillAll(form, uc, "txtNameSimplified", "张三", "txtCredentialsCode", "110105194912310021")
@@ -92,6 +94,13 @@ Public Class RecordSectionTests
                                     FillAll(form, uc, "txtSubNo", "20190001210005")
                                     Press(form, "btnSave")
                                     Assert.Equal({"课题编号中 基金类型不正确！"}, Messages)
+                                    ' An amount that is no number fails the insert: the stored row stays and so does editing.
+                                    Press(form, "btnEdit")
+                                    FillAll(form, uc, "txtApplyFund", ".")
+                                    Press(form, "btnSave")
+                                    Assert.Equal(2, Messages.Count)
+                                    Assert.Equal("取消", Button(form, "btnEdit").Text)
+                                    Press(form, "btnEdit")
                                 End Sub)
                  Assert.Equal({"20190001210005|代数学|11014|声学|14020|1|12.5|2"},
                               Query("SELECT subject_no, disc_name, disc_code, related_disc, related_disc_code, study_type, apply_fund, else_subsidy FROM proj_basicinfo WHERE doc_type='21'").Select(Function(r) String.Join("|", r)))

@@ -66,6 +66,12 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub Des3DecodesWhatItEncodedToTheSameBytes()
+        Dim data As Byte() = Text.Encoding.UTF8.GetBytes("申请书")
+        Assert.Equal(data, Des3DecodeCBC(Des3EncodeCBC(data)))
+    End Sub
+
+    <Fact>
     Public Sub IsEmailAndIsPhoneCheckTheirShapes()
         Assert.True(IsEmail("zhang.san@example.edu.cn"))
         Assert.False(IsEmail("zhang@localhost"))
