@@ -399,7 +399,8 @@ Public Class UcBaseInfo_basic
             alertMsg(ex.Message, "提示")
             Return False
         Finally
-            ' Closing without a commit rolls the delete back.
+            ' Without a commit, this rolls the delete back.
+            If transaction IsNot Nothing Then transaction.Dispose()
             CloseConn()
         End Try
         Return True
