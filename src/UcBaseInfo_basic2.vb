@@ -78,8 +78,8 @@ Public Class UcBaseInfo_basic2
             txtFilingDate.Focus()
             Return False
         Else
-            ' IsDate accepts any text VB can parse as a date. The text is stored in Word and the
-            ' database as typed, not reformatted to YYYY-MM-DD.
+            ' IsDate is UtilsModule's strict check, so only YYYY-MM-DD passes. The text is stored in
+            ' Word and the database as typed.
             If Not IsDate(filing_date) Then
                 alertMsg("推荐日期" + " 格式不正确 如：2017-01-01", "提示")
                 txtFilingDate.Focus()
