@@ -209,8 +209,8 @@ Public Class UcBaseInfo_basic
 
     ''' <summary>
     ''' Check runs first, so nothing is written to Word or the database unless every field passes.
-    ''' After a successful write, Cancel disables the controls and reloads them through init, so the form
-    ''' then shows what was stored.
+    ''' After a successful write, Cancel disables the controls and reloads them through init, so the
+    ''' form then shows what was stored. A failed write returns False and keeps the edits.
     ''' </summary>
     Public Function Save() As Boolean Implements IUserControl.Save
         If Not Check() Then
@@ -333,7 +333,8 @@ Public Class UcBaseInfo_basic
         Me.wordTable.Cell(20, 1).Range.Text = Me.txtAbstract.Text
 
         ' Deleting every row for this doc_type before inserting keeps one row per fund type, which
-        ' init's read loop relies on. Both run in one transaction, so a failed insert keeps the old row.
+        ' init's read loop relies on. Both run in one transaction, so a failed insert keeps the old
+        ' row.
         Dim transaction As SQLite.SQLiteTransaction = Nothing
         If OpenConn() Then
             transaction = GetConn.BeginTransaction()
