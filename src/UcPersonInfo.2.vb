@@ -1,7 +1,0 @@
-Imports Microsoft.Office.Interop
-
-Partial Public Class UcPersonInfo
-    Inherits System.Windows.Forms.UserControl
-    Implements IUserControl
-
-End Class
