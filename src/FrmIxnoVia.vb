@@ -68,9 +68,9 @@ Public Class FrmIxnoVia
         _UCTables = New Dictionary(Of String, IUserControl)
         _UCStateTables = New Dictionary(Of String, IButtonEvent)
 
-        Dim hydbaseinfoBasic2 As IUserControl = New UcBaseInfo_basic2("一、被推荐者简况")
+        Dim baseInfo As IUserControl = New UcBaseInfo_basic2("一、被推荐者简况")
         _UCTables.Add("1_1", New UcBeRecPersonInfo("一、被推荐者简况"))
-        _UCTables.Add("1_2", hydbaseinfoBasic2)
+        _UCTables.Add("1_2", baseInfo)
 
         _UCTables.Add("2", New UcEnterWord("", "二、被推荐者学习、进修与工作简历节点开始"))
         _UCTables.Add("3", New UcEnterWord("", "三、最近三年完成课堂教学情况节点开始"))
@@ -181,38 +181,38 @@ Public Class FrmIxnoVia
             g_multipleChooseStr = ""
             ' Only two levels are read. A root with children adds its checked children and never
             ' itself; a root without children adds itself when checked.
-            For Each rJCode As TreeNode In tvCode.Nodes
-                If rJCode.Nodes.Count > 0 Then
-                    For Each rTCode As TreeNode In rJCode.Nodes
-                        If rTCode.Checked Then
-                            g_multipleChooseStr += rTCode.Text & ";"
+            For Each parentNode As TreeNode In tvCode.Nodes
+                If parentNode.Nodes.Count > 0 Then
+                    For Each childNode As TreeNode In parentNode.Nodes
+                        If childNode.Checked Then
+                            g_multipleChooseStr += childNode.Text & ";"
                         End If
                     Next
-                ElseIf rJCode.Checked Then
-                    g_multipleChooseStr += rJCode.Text & ";"
+                ElseIf parentNode.Checked Then
+                    g_multipleChooseStr += parentNode.Text & ";"
                 End If
             Next
 
-            Dim text2 As String = ""
-            Dim arrayDoc() As String = g_multipleChooseStr.Split(";")
+            Dim codes As String = ""
+            Dim entries() As String = g_multipleChooseStr.Split(";")
             ' The split keeps a trailing empty element because every entry ends in ";". For
             ' "A-x;B-y;" the array is {"A-x","B-y",""} with Length 3, so i < 2 takes the part
             ' before the first "-" of the two real entries and i < 1 puts a comma only between
             ' them, giving "A,B". The other passes add nothing.
-            For i = 0 To arrayDoc.Length
-                If i < arrayDoc.Length - 1 Then
-                    Dim arrayDoc2() As String = arrayDoc.GetValue(i).Split("-")
-                    text2 += arrayDoc2.GetValue(0).ToString
+            For i = 0 To entries.Length
+                If i < entries.Length - 1 Then
+                    Dim parts() As String = entries.GetValue(i).Split("-")
+                    codes += parts.GetValue(0).ToString
                 End If
 
-                If i < arrayDoc.Length - 2 Then
-                    text2 += ","
+                If i < entries.Length - 2 Then
+                    codes += ","
                 End If
             Next
             ' selectedCtrl gets the full ";"-terminated list and selectedCtrl2 the comma-joined
             ' leading parts.
             selectedCtrl.Text = g_multipleChooseStr
-            selectedCtrl2.Text = text2
+            selectedCtrl2.Text = codes
         End If
     End Sub
 
@@ -326,22 +326,19 @@ Public Class FrmIxnoVia
     ''' </summary>
     Private Sub PanelCtrlPaint()
         pnlHint.Refresh()
-        Dim graphica As System.Drawing.Graphics = pnlHint.CreateGraphics
-        Dim pai As PaintEventArgs = New PaintEventArgs(graphica, pnlHint.DisplayRectangle)
-        ControlPaint.DrawBorder(pai.Graphics, pnlHint.DisplayRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
-        graphica.Dispose()
+        Dim hintGraphics As System.Drawing.Graphics = pnlHint.CreateGraphics
+        ControlPaint.DrawBorder(hintGraphics, pnlHint.DisplayRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        hintGraphics.Dispose()
 
         pnlContent.Refresh()
-        Dim graphica2 As System.Drawing.Graphics = pnlContent.CreateGraphics
-        Dim pai2 As PaintEventArgs = New PaintEventArgs(graphica2, pnlContent.ClientRectangle)
-        ControlPaint.DrawBorder(pai2.Graphics, pnlContent.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
-        graphica2.Dispose()
+        Dim contentGraphics As System.Drawing.Graphics = pnlContent.CreateGraphics
+        ControlPaint.DrawBorder(contentGraphics, pnlContent.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        contentGraphics.Dispose()
 
         pnlButton.Refresh()
-        Dim graphica3 As System.Drawing.Graphics = pnlButton.CreateGraphics
-        Dim pai3 As PaintEventArgs = New PaintEventArgs(graphica3, pnlButton.ClientRectangle)
-        ControlPaint.DrawBorder(pai3.Graphics, pnlButton.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
-        graphica3.Dispose()
+        Dim buttonGraphics As System.Drawing.Graphics = pnlButton.CreateGraphics
+        ControlPaint.DrawBorder(buttonGraphics, pnlButton.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        buttonGraphics.Dispose()
     End Sub
 
     ''' <summary>
@@ -349,18 +346,16 @@ Public Class FrmIxnoVia
     ''' </summary>
     Private Sub scLeft_SplitterMoved(ByVal sender As Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles scLeft.SplitterMoved
         pnlLeftTree.Refresh()
-        Dim graphica As System.Drawing.Graphics = pnlLeftTree.CreateGraphics
-        Dim pai As PaintEventArgs = New PaintEventArgs(graphica, pnlLeftTree.ClientRectangle)
-        ControlPaint.DrawBorder(pai.Graphics, pnlLeftTree.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
-        graphica.Dispose()
+        Dim graphics As System.Drawing.Graphics = pnlLeftTree.CreateGraphics
+        ControlPaint.DrawBorder(graphics, pnlLeftTree.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        graphics.Dispose()
     End Sub
 
     Private Sub scRight_SplitterMoved(ByVal sender As Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles scRight.SplitterMoved
         pnlContent.Refresh()
-        Dim graphica As System.Drawing.Graphics = pnlContent.CreateGraphics
-        Dim pai As PaintEventArgs = New PaintEventArgs(graphica, pnlContent.ClientRectangle)
-        ControlPaint.DrawBorder(pai.Graphics, pnlContent.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
-        graphica.Dispose()
+        Dim graphics As System.Drawing.Graphics = pnlContent.CreateGraphics
+        ControlPaint.DrawBorder(graphics, pnlContent.ClientRectangle, System.Drawing.Color.Gray, ButtonBorderStyle.Solid)
+        graphics.Dispose()
     End Sub
 
     ''' <summary>

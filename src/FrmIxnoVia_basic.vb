@@ -35,14 +35,14 @@ Public Class FrmIxnoVia_basic
     End Sub
 
     '窗体控件重新绘制
-    Private Sub FrmEvnoLor_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub FrmIxnoVia_basic_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         PanelCtrlPaint()
     End Sub
 
     ''' <summary>
     ''' Clears the shared fields so nothing left over from this form is seen after it closes.
     ''' </summary>
-    Private Sub FrmEvnoLor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FrmIxnoVia_basic_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         g_form = Nothing
         g_docType = Nothing
         _UCTables = Nothing
@@ -50,7 +50,7 @@ Public Class FrmIxnoVia_basic
         _CurrentUCIndex = Nothing
     End Sub
 
-    Private Sub FrmEvnoLor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmIxnoVia_basic_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' CheckCloseForm runs only once Load has filled the tables. It is given e, so it can stop
         ' the close.
         If _UCStateTables.Count > 0 Then
@@ -59,7 +59,7 @@ Public Class FrmIxnoVia_basic
     End Sub
 
 #Region "窗体的各自功能初始化 保存相关类地址和类窗体控件 初始化加载子窗体 初始化节点用到的状态机"
-    Private Sub FrmEvnoLor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FrmIxnoVia_basic_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         lblTitle.Text = Me.Text
         '定义和初始化代码标准
@@ -179,23 +179,23 @@ Public Class FrmIxnoVia_basic
 
     '代码复选节点检测 
     Private Sub tvCode_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvCode.AfterCheck
-        Dim f As Boolean, c As String, selectValue As String
+        Dim allChecked As Boolean, codes As String
         ' Changes made from code (CheckAllChildNodes, or the parent update below) arrive with
         ' Action Unknown and are ignored here. Without this, they would re-enter this handler and
         ' rebuild the selection on every cascade.
         If e.Action = TreeViewAction.Unknown Then Exit Sub
         CheckAllChildNodes(e.Node, e.Node.Checked)
-        f = True
+        allChecked = True
         '父节点的状态改变 如果所有子节点都选中它才选中
         If Not e.Node.Parent Is Nothing Then
             For num As Integer = 0 To e.Node.Parent.Nodes.Count - 1
                 If e.Node.Parent.Nodes(num).Checked = False Then
-                    f = False
+                    allChecked = False
                 End If
             Next num
             ' A parent counts as checked only when all its children are. Setting it here fires
             ' AfterCheck with Action Unknown, which returns at once.
-            e.Node.Parent.Checked = f
+            e.Node.Parent.Checked = allChecked
         End If
         ' Only top-level nodes and their direct children are read. A node that has children adds
         ' only its checked children, never its own text.
@@ -213,25 +213,25 @@ Public Class FrmIxnoVia_basic
                 End If
             End If
         Next
-        Dim str1() As String, str2() As String
-        c = ""
-        str2 = g_multipleChooseStr.Split(";")
+        Dim parts() As String, entries() As String
+        codes = ""
+        entries = g_multipleChooseStr.Split(";")
         ' The loop bound is one past the end and the two guards do the trimming. Because every
-        ' entry ends with ";", Split leaves an empty last element. Example: "A-x;B-y;" splits to 3
-        ' parts, and c becomes "A,B": the part before "-" of each, joined by commas.
-        For i As Integer = 0 To str2.Length
-            If i < str2.Length - 1 Then
-                str1 = str2.GetValue(i).Split("-")
-                c = c & str1.GetValue(0).ToString
+        ' entry ends with ";", Split leaves an empty last element. Example: "A-x;B-y;" splits into 3
+        ' entries, and codes becomes "A,B": the part before "-" of each, joined by commas.
+        For i As Integer = 0 To entries.Length
+            If i < entries.Length - 1 Then
+                parts = entries.GetValue(i).Split("-")
+                codes = codes & parts.GetValue(0).ToString
             End If
-            If i < str2.Length - 2 Then
-                c = c & ","
+            If i < entries.Length - 2 Then
+                codes = codes & ","
             End If
         Next
         ' selectedCtrl gets the full texts separated by ";", and selectedCtrl2 gets just the
         ' leading codes separated by ",".
         selectedCtrl.Text = g_multipleChooseStr
-        selectedCtrl2.Text = c
+        selectedCtrl2.Text = codes
 
     End Sub
 
@@ -531,7 +531,7 @@ Public Class FrmIxnoVia_basic
     End Sub
 
     '窗体改变大小开始
-    Private Sub FrmEvnoLor_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
+    Private Sub FrmIxnoVia_basic_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
         PanelCtrlPaint()
     End Sub
 

@@ -86,7 +86,7 @@ Public Class TextBoxEx
     End Sub
 
 
-    Dim WM_PASTEDATA As Integer = &H302
+    Dim WM_PASTE As Integer = &H302
     Dim WM_CHAR As Integer = &H102
     ''' <summary>
     ''' 处理剪贴板
@@ -96,7 +96,7 @@ Public Class TextBoxEx
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         ' 0x302 is the Windows paste message. The clipboard text is replayed one character at a
         ' time as WM_CHAR, so each character goes through OnKeyPress and the byte limit.
-        If m.Msg = WM_PASTEDATA Then
+        If m.Msg = WM_PASTE Then
             SendCharFromClipboard()
         Else
             MyBase.WndProc(m)

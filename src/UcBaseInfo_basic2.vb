@@ -55,9 +55,9 @@ Public Class UcBaseInfo_basic2
             ' The number must be 2019, then four digits, then "2", one character from the class,
             ' then four digits. That is 14 characters in all, matching txtSubjectNo's
             ' MaxByteLength of 14.
-            Dim rec As New System.Text.RegularExpressions.Regex("^2019([0-9]{4}2[1,3][0-9]{4})$")
-            Dim ma As System.Text.RegularExpressions.Match = rec.Match(subject_no)
-            If ma.Success Then
+            Dim subNoRegex As New System.Text.RegularExpressions.Regex("^2019([0-9]{4}2[1,3][0-9]{4})$")
+            Dim subNoMatch As System.Text.RegularExpressions.Match = subNoRegex.Match(subject_no)
+            If subNoMatch.Success Then
                 ' Index 8, length 2 is the "2" plus the class character. For example,
                 ' "20191234215678" gives "21", which must equal g_docType.
                 Dim subString = subject_no.Substring(8, 2)
@@ -260,8 +260,8 @@ Public Class UcBaseInfo_basic2
         ' fills both.
         SetSelectedCtrl(sender, txtDisciplineCode, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
-        Dim sub_code As TextBoxEx = CType(sender, TextBoxEx)
-        Dim codeTag As String = CStr(sub_code.Tag)
+        Dim txtCtrl As TextBoxEx = CType(sender, TextBoxEx)
+        Dim codeTag As String = CStr(txtCtrl.Tag)
         ' The Tag "subject" is the key looked up in g_tvCode.
         getNode(codeTag, g_tvCode, Nothing, True, True)
         doTextAlignIsRight(Nothing)
@@ -276,8 +276,8 @@ Public Class UcBaseInfo_basic2
     Private Sub txtRelatedDisc_GotFocus(sender As Object, e As EventArgs) Handles txtRelatedDisc.GotFocus
         SetSelectedCtrl(sender, txtRelatedDiscCode, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
-        Dim sub_code As TextBoxEx = CType(sender, TextBoxEx)
-        Dim codeTag As String = CStr(sub_code.Tag)
+        Dim txtCtrl As TextBoxEx = CType(sender, TextBoxEx)
+        Dim codeTag As String = CStr(txtCtrl.Tag)
         getNode(codeTag, g_tvCode, Nothing, True, True)
         doTextAlignIsRight(Nothing)
     End Sub
