@@ -257,8 +257,7 @@ Public Class FrmIxnoVia
         ' selection is collapsed to an insertion point at the start of section 3 before the
         ' section is saved.
         Dim rangeStart As Integer = g_doc.Sections(3).Range.Start
-        Dim rangeend As Integer = rangeStart
-        g_doc.Range(rangeStart, rangeend).Select()
+        g_doc.Range(rangeStart, rangeStart).Select()
 
         ' The document is unprotected only while the section writes into it.
         UnProtectDoc()

@@ -360,41 +360,36 @@ Public Class FrmIxnoVia_basic
         ' Refresh repaints first, then the border is drawn straight away so it shows during
         ' resizing. Otherwise it would wait for the next Paint.
         Me.pnlHint.Refresh()
-        Dim pe2 As System.Windows.Forms.PaintEventArgs
-        pe2 = New System.Windows.Forms.PaintEventArgs(Me.pnlHint.CreateGraphics(), Me.pnlHint.DisplayRectangle)
-        ControlPaint.DrawBorder(pe2.Graphics, Me.pnlHint.DisplayRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
-        pe2.Graphics.Dispose()
+        Dim hintGraphics As Graphics = Me.pnlHint.CreateGraphics()
+        ControlPaint.DrawBorder(hintGraphics, Me.pnlHint.DisplayRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        hintGraphics.Dispose()
 
         Me.pnlContent.Refresh()
-        Dim pe As System.Windows.Forms.PaintEventArgs
-        pe = New System.Windows.Forms.PaintEventArgs(Me.pnlContent.CreateGraphics(), Me.pnlContent.ClientRectangle)
-        ControlPaint.DrawBorder(pe.Graphics, Me.pnlContent.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
-        pe.Graphics.Dispose()
+        Dim contentGraphics As Graphics = Me.pnlContent.CreateGraphics()
+        ControlPaint.DrawBorder(contentGraphics, Me.pnlContent.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        contentGraphics.Dispose()
 
         Me.pnlButton.Refresh()
-        Dim pe4 As System.Windows.Forms.PaintEventArgs
-        pe4 = New System.Windows.Forms.PaintEventArgs(Me.pnlButton.CreateGraphics(), Me.pnlButton.ClientRectangle)
-        ControlPaint.DrawBorder(pe4.Graphics, Me.pnlButton.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
-        pe4.Graphics.Dispose()
+        Dim buttonGraphics As Graphics = Me.pnlButton.CreateGraphics()
+        ControlPaint.DrawBorder(buttonGraphics, Me.pnlButton.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        buttonGraphics.Dispose()
 
     End Sub
 
     '树控件宽度变化的时候 画边框
     Private Sub scLeft_SplitterMoved(ByVal sender As Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles scLeft.SplitterMoved
         Me.pnlLeftTree.Refresh()
-        Dim pe3 As System.Windows.Forms.PaintEventArgs
-        pe3 = New System.Windows.Forms.PaintEventArgs(Me.pnlLeftTree.CreateGraphics(), Me.pnlLeftTree.ClientRectangle)
-        ControlPaint.DrawBorder(pe3.Graphics, Me.pnlLeftTree.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
-        pe3.Graphics.Dispose()
+        Dim treeGraphics As Graphics = Me.pnlLeftTree.CreateGraphics()
+        ControlPaint.DrawBorder(treeGraphics, Me.pnlLeftTree.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        treeGraphics.Dispose()
     End Sub
 
     '右边内容控件宽度变化的时候 画边框
     Private Sub scRight_SplitterMoved(ByVal sender As Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles scRight.SplitterMoved
         Me.pnlContent.Refresh()
-        Dim pe3 As System.Windows.Forms.PaintEventArgs
-        pe3 = New System.Windows.Forms.PaintEventArgs(Me.pnlContent.CreateGraphics(), Me.pnlContent.ClientRectangle)
-        ControlPaint.DrawBorder(pe3.Graphics, Me.pnlContent.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
-        pe3.Graphics.Dispose()
+        Dim contentGraphics As Graphics = Me.pnlContent.CreateGraphics()
+        ControlPaint.DrawBorder(contentGraphics, Me.pnlContent.ClientRectangle, Color.Gray, ButtonBorderStyle.Solid) '画边框
+        contentGraphics.Dispose()
     End Sub
 
     '图片上面的文字背景调节

@@ -247,46 +247,26 @@ Public Class UcBaseInfo_basic
                 Dim sqlDr As SQLite.SQLiteDataReader = sqlCommand.ExecuteReader()
 
                 While sqlDr.Read()
-                    Dim subjectNo As String = sqlDr("subject_no").ToString()
-                    Dim subjectName As String = sqlDr("subject_name").ToString()
-                    Dim filingDate As String = sqlDr("filing_date").ToString()
-                    Dim discName As String = sqlDr("disc_name").ToString()
-                    Dim discCode As String = sqlDr("disc_code").ToString()
-                    Dim relatedDisc As String = sqlDr("related_disc").ToString()
-                    Dim relatedDiscCode As String = sqlDr("related_disc_code").ToString()
-                    Dim topic As String = sqlDr("topic").ToString()
-                    Dim groupPopu As String = sqlDr("group_popu").ToString()
-                    Dim under35 As String = sqlDr("under_35").ToString()
-                    Dim studyTypeName As String = sqlDr("study_type_name").ToString()
-                    Dim studyType As String = sqlDr("study_type").ToString()
-                    Dim applyFund As String = sqlDr("apply_fund").ToString()
-                    Dim elseSubsidyName As String = sqlDr("else_subsidy_name").ToString()
-                    Dim elseSubsidy As String = sqlDr("else_subsidy").ToString()
-                    Dim startDate As String = sqlDr("start_date").ToString()
-                    Dim endDate As String = sqlDr("end_date").ToString()
-                    Dim abstract As String = sqlDr("abstract").ToString()
-                    Dim docType As String = sqlDr("doc_type").ToString()
-
-                    Me.txtSubNo.Text = subjectNo
-                    Me.txtSubName.Text = subjectName
-                    Me.txtFilingDate.Text = filingDate
-                    Me.txtDiscName.Text = discName
-                    Me.txtRelatedDisc.Text = relatedDisc
+                    Me.txtSubNo.Text = sqlDr("subject_no").ToString()
+                    Me.txtSubName.Text = sqlDr("subject_name").ToString()
+                    Me.txtFilingDate.Text = sqlDr("filing_date").ToString()
+                    Me.txtDiscName.Text = sqlDr("disc_name").ToString()
+                    Me.txtRelatedDisc.Text = sqlDr("related_disc").ToString()
                     ' The display name goes into the text box and the raw code into the hidden
                     ' label. The label is what gets saved, so the two must be set together.
-                    Me.txtStudyType.Text = studyTypeName
-                    Me.lblStudyType.Text = studyType
-                    Me.txtDiscCode.Text = discCode
-                    Me.txtRelatedDiscCode.Text = relatedDiscCode
-                    Me.txtApplyFund.Text = applyFund
-                    Me.txtStartDate.Text = startDate
-                    Me.txtEndDate.Text = endDate
-                    Me.txtGroupPopu.Text = groupPopu
-                    Me.txtUnder35.Text = under35
-                    Me.txtElseSubsidy.Text = elseSubsidyName
-                    Me.lblElseSubsidy.Text = elseSubsidy
-                    Me.txtTopic.Text = topic
-                    Me.txtAbstract.Text = abstract
+                    Me.txtStudyType.Text = sqlDr("study_type_name").ToString()
+                    Me.lblStudyType.Text = sqlDr("study_type").ToString()
+                    Me.txtDiscCode.Text = sqlDr("disc_code").ToString()
+                    Me.txtRelatedDiscCode.Text = sqlDr("related_disc_code").ToString()
+                    Me.txtApplyFund.Text = sqlDr("apply_fund").ToString()
+                    Me.txtStartDate.Text = sqlDr("start_date").ToString()
+                    Me.txtEndDate.Text = sqlDr("end_date").ToString()
+                    Me.txtGroupPopu.Text = sqlDr("group_popu").ToString()
+                    Me.txtUnder35.Text = sqlDr("under_35").ToString()
+                    Me.txtElseSubsidy.Text = sqlDr("else_subsidy_name").ToString()
+                    Me.lblElseSubsidy.Text = sqlDr("else_subsidy").ToString()
+                    Me.txtTopic.Text = sqlDr("topic").ToString()
+                    Me.txtAbstract.Text = sqlDr("abstract").ToString()
                 End While
 
                 sqlDr.Close()
@@ -416,8 +396,6 @@ Public Class UcBaseInfo_basic
     Private Sub doTextAlignIsRight(obj As Object)
         If selCtrl IsNot Nothing Then
             If selCtrl IsNot obj Then
-                Dim ctrl As TextBoxEx = selCtrl
-
                 If selCtrl.Tag.Equals("number") Then
                     selCtrl.TextAlign = HorizontalAlignment.Right
                 End If

@@ -206,7 +206,6 @@ Public Class UcBaseInfo_basic2
         '恢复之前获得焦点的文本框的对齐方式
         If selCtrl IsNot Nothing Then
             If selCtrl IsNot obj Then
-                Dim tb As TextBoxEx = selCtrl
                 If selCtrl.Tag.Equals("number") Then
                     selCtrl.TextAlign = HorizontalAlignment.Right
                 End If

@@ -8,7 +8,7 @@ Partial Public Class UcBeRecPersonInfo
 #Region "本地函数"
 
     Private Sub txtFinalDegree_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFinalDegree.GotFocus
-        SetSelectedCtrl(CType(sender, System.Windows.Forms.Control), lblFinalDegree, False, g_tvCode)
+        SetSelectedCtrl(sender, lblFinalDegree, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
         ' The cast throws InvalidCastException if this handler is ever wired to a control that is
         ' not a TextBoxEx. The Tag value is the key handed to getNode, so each coded box needs its
@@ -26,7 +26,7 @@ Partial Public Class UcBeRecPersonInfo
     End Sub
 
     Private Sub txtAwardArea_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAwardArea.GotFocus
-        SetSelectedCtrl(CType(sender, System.Windows.Forms.Control), lblAwardArea, False, g_tvCode)
+        SetSelectedCtrl(sender, lblAwardArea, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim txtBox As TextBoxEx = CType(sender, TextBoxEx)
         Dim strTag As String = CStr(txtBox.Tag)
@@ -36,7 +36,7 @@ Partial Public Class UcBeRecPersonInfo
 
     Private Sub txtAwardSchool_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAwardSchool.GotFocus
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
-        g_lblHint.Text = HintModule.GetCharX(CStr(50))
+        g_lblHint.Text = HintModule.GetCharX(50)
     End Sub
 
     Private Sub txtOfficePhone_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOfficePhone.GotFocus
@@ -51,12 +51,12 @@ Partial Public Class UcBeRecPersonInfo
 
     Private Sub txtMobilePhone_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMobilePhone.GotFocus
         Call SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
-        g_lblHint.Text = HintModule.GetByteX(CStr(30))
+        g_lblHint.Text = HintModule.GetByteX(30)
     End Sub
 
     Private Sub txtEmail_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEmail.GotFocus
         Call SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
-        g_lblHint.Text = HintModule.GetByteX(CStr(255))
+        g_lblHint.Text = HintModule.GetByteX(255)
     End Sub
 
     Private Sub txtPersonalWebpage_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPersonalWebPage.GotFocus
@@ -65,7 +65,7 @@ Partial Public Class UcBeRecPersonInfo
     End Sub
 
     Private Sub txtWorkUnit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWorkUnit.GotFocus
-        SetSelectedCtrl(CType(sender, System.Windows.Forms.Control), lblWorkUnit, False, g_tvCode)
+        SetSelectedCtrl(sender, lblWorkUnit, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim txtBox As TextBoxEx = CType(sender, TextBoxEx)
         Dim strTag As String = CStr(txtBox.Tag)
@@ -79,26 +79,26 @@ Partial Public Class UcBeRecPersonInfo
 
     Private Sub txtAddress_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAddress.GotFocus
         Call SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
-        g_lblHint.Text = HintModule.GetByteX(CStr(255))
+        g_lblHint.Text = HintModule.GetByteX(255)
     End Sub
 
     Private Sub txtPostalCode_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPostalCode.GotFocus
         Call SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
-        g_lblHint.Text = HintModule.GetByteX(CStr(6))
+        g_lblHint.Text = HintModule.GetByteX(6)
     End Sub
 
     Private Sub txtLanguage1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLanguage1.GotFocus
         Call SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
-        g_lblHint.Text = HintModule.GetByteX(CStr(15))
+        g_lblHint.Text = HintModule.GetByteX(15)
     End Sub
 
     Private Sub txtLanguage2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLanguage2.GotFocus
         Call SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
-        g_lblHint.Text = HintModule.GetByteX(CStr(15))
+        g_lblHint.Text = HintModule.GetByteX(15)
     End Sub
 
     Private Sub txtDegree1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDegree1.GotFocus
-        SetSelectedCtrl(CType(sender, System.Windows.Forms.Control), lblDegree1, False, g_tvCode)
+        SetSelectedCtrl(sender, lblDegree1, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim txtBox As TextBoxEx = CType(sender, TextBoxEx)
         Dim strTag As String = CStr(txtBox.Tag)
@@ -107,7 +107,7 @@ Partial Public Class UcBeRecPersonInfo
         getNode(strTag, g_tvCode, Nothing, True, True)
     End Sub
     Private Sub txtDegree2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDegree2.GotFocus
-        SetSelectedCtrl(CType(sender, System.Windows.Forms.Control), lblDegree2, False, g_tvCode)
+        SetSelectedCtrl(sender, lblDegree2, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim txtBox As TextBoxEx = CType(sender, TextBoxEx)
         Dim strTag As String = CStr(txtBox.Tag)
@@ -117,7 +117,7 @@ Partial Public Class UcBeRecPersonInfo
     Private Sub txtCode1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCode1.GotFocus
         ' These code boxes pass Nothing as the first argument and themselves where the other coded
         ' fields pass their label.
-        SetSelectedCtrl(Nothing, CType(sender, System.Windows.Forms.Control), False, g_tvCode)
+        SetSelectedCtrl(Nothing, sender, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim txtBox As TextBoxEx = CType(sender, TextBoxEx)
         Dim strTag As String = CStr(txtBox.Tag)
@@ -125,7 +125,7 @@ Partial Public Class UcBeRecPersonInfo
     End Sub
 
     Private Sub txtCode2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCode2.GotFocus
-        SetSelectedCtrl(Nothing, CType(sender, System.Windows.Forms.Control), False, g_tvCode)
+        SetSelectedCtrl(Nothing, sender, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim txtBox As TextBoxEx = CType(sender, TextBoxEx)
         Dim strTag As String = CStr(txtBox.Tag)
@@ -133,7 +133,7 @@ Partial Public Class UcBeRecPersonInfo
     End Sub
 
     Private Sub txtCode3_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCode3.GotFocus
-        SetSelectedCtrl(Nothing, CType(sender, System.Windows.Forms.Control), False, g_tvCode)
+        SetSelectedCtrl(Nothing, sender, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim txtBox As TextBoxEx = CType(sender, TextBoxEx)
         Dim strTag As String = CStr(txtBox.Tag)
@@ -142,12 +142,12 @@ Partial Public Class UcBeRecPersonInfo
 
     Private Sub txtParttimeJob_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtParttimeJob.GotFocus
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
-        g_lblHint.Text = HintModule.GetCharX(CStr(45))
+        g_lblHint.Text = HintModule.GetCharX(45)
     End Sub
 
     Private Sub txtIntroduction_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIntroduction.GotFocus
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
-        g_lblHint.Text = HintModule.GetCharX(CStr(400))
+        g_lblHint.Text = HintModule.GetCharX(400)
     End Sub
 
 
@@ -218,8 +218,7 @@ Partial Public Class UcBeRecPersonInfo
         ' KeyPress runs before the key is applied, so this figure still reflects the old text.
         ' TextChanged below refreshes it once the text actually changes.
         lngLength = CInt(Math.Floor((txtParttimeJob.MaxByteLength - UtilsModule.GetByteLength(txtParttimeJob.Text)) / 2))
-        Dim strFormat As String = " 学术兼职（限输入" & lngLength.ToString & "字）"
-        lblParttimeJob.Text = strFormat
+        lblParttimeJob.Text = " 学术兼职（限输入" & lngLength.ToString & "字）"
     End Sub
 
     Private Sub txtParttimeJob_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtParttimeJob.TextChanged
@@ -228,8 +227,7 @@ Partial Public Class UcBeRecPersonInfo
         ' counts in turn. If the text ever exceeds MaxByteLength, the count goes negative and
         ' Floor rounds it down, so one byte over shows -1.
         lngLength = CInt(Math.Floor((txtParttimeJob.MaxByteLength - UtilsModule.GetByteLength(txtParttimeJob.Text)) / 2))
-        Dim strFormat As String = " 学术兼职（限输入" & lngLength.ToString & "字）"
-        lblParttimeJob.Text = strFormat
+        lblParttimeJob.Text = " 学术兼职（限输入" & lngLength.ToString & "字）"
     End Sub
 
     Private Sub txtIntroduction_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtIntroduction.KeyPress
@@ -238,16 +236,14 @@ Partial Public Class UcBeRecPersonInfo
         ' Same byte-to-character count as the part-time job box, applied to the introduction box
         ' and its label. Keep this and the TextChanged handler below in step.
         lngLength = CInt(Math.Floor((txtIntroduction.MaxByteLength - UtilsModule.GetByteLength(txtIntroduction.Text)) / 2))
-        Dim strFormat As String = " 当前从事的教学、研究工作简介（限输入" & lngLength.ToString & "字）"
-        lblIntroduction.Text = strFormat
+        lblIntroduction.Text = " 当前从事的教学、研究工作简介（限输入" & lngLength.ToString & "字）"
 
     End Sub
 
     Private Sub txtIntroduction_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIntroduction.TextChanged
         Dim lngLength As Integer
         lngLength = CInt(Math.Floor((txtIntroduction.MaxByteLength - UtilsModule.GetByteLength(txtIntroduction.Text)) / 2))
-        Dim strFormat As String = " 当前从事的教学、研究工作简介（限输入" & lngLength.ToString & "字）"
-        lblIntroduction.Text = strFormat
+        lblIntroduction.Text = " 当前从事的教学、研究工作简介（限输入" & lngLength.ToString & "字）"
     End Sub
 
     Private Sub txtMobilePhone_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMobilePhone.KeyPress

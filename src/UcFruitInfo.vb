@@ -329,35 +329,31 @@ Public Class UcFruitInfo
         If (Me.DataGridView1.Rows.Count = 0) Then
             Return
         End If
-        Dim text As String = Me.txtAwardDate.Text
         ' Each box mirrors its text into its own column of the selected row, so the grid always
         ' holds the edited values that Check and InsertToWord read. An empty grid is skipped
         ' because Rows(selectedIndex) has no row to take it.
-        Me.DataGridView1.Rows(selectedIndex).Cells(1).Value = text
+        Me.DataGridView1.Rows(selectedIndex).Cells(1).Value = Me.txtAwardDate.Text
     End Sub
 
     Private Sub txtResultName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtResultName.TextChanged
         If (Me.DataGridView1.Rows.Count = 0) Then
             Return
         End If
-        Dim text As String = Me.txtResultName.Text
-        Me.DataGridView1.Rows(selectedIndex).Cells(2).Value = text
+        Me.DataGridView1.Rows(selectedIndex).Cells(2).Value = Me.txtResultName.Text
     End Sub
 
     Private Sub txtAwardDepartment_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAwardDepartment.TextChanged
         If (Me.DataGridView1.Rows.Count = 0) Then
             Return
         End If
-        Dim text As String = Me.txtAwardDepartment.Text
-        Me.DataGridView1.Rows(selectedIndex).Cells(3).Value = text
+        Me.DataGridView1.Rows(selectedIndex).Cells(3).Value = Me.txtAwardDepartment.Text
     End Sub
 
     Private Sub txtAwardLevel_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAwardLevel.TextChanged
         If (Me.DataGridView1.Rows.Count = 0) Then
             Return
         End If
-        Dim text As String = Me.txtAwardLevel.Text
-        Me.DataGridView1.Rows(selectedIndex).Cells(4).Value = text
+        Me.DataGridView1.Rows(selectedIndex).Cells(4).Value = Me.txtAwardLevel.Text
     End Sub
 
 
@@ -369,8 +365,7 @@ Public Class UcFruitInfo
         If (Me.DataGridView1.Rows.Count = 0) Then
             Return
         End If
-        Dim text As String = Me.txtRanking.Text
-        Me.DataGridView1.Rows(selectedIndex).Cells(5).Value = text
+        Me.DataGridView1.Rows(selectedIndex).Cells(5).Value = Me.txtRanking.Text
     End Sub
 
     Private Sub txtRanking_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRanking.GotFocus

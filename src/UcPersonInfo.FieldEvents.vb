@@ -314,8 +314,7 @@ Partial Public Class UcPersonInfo
         ' Assumes two bytes per character and rounds down. Example: MaxByteLength 90 with 11 bytes
         ' used gives Floor(79 / 2) = 39 characters left.
         Dim remainLength As Integer = CInt(Math.Floor((txtParttimeJob.MaxByteLength - GetByteLength(txtParttimeJob.Text)) / 2))
-        Dim txt As String = " 学术兼职（限输入" & remainLength.ToString & "字）"
-        lblParttimeJob.Text = txt
+        lblParttimeJob.Text = " 学术兼职（限输入" & remainLength.ToString & "字）"
     End Sub
 
     ''' <summary>
@@ -323,8 +322,7 @@ Partial Public Class UcPersonInfo
     ''' </summary>
     Private Sub txtParttimeJob_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtParttimeJob.TextChanged
         Dim remainLength As Integer = CInt(Math.Floor((txtParttimeJob.MaxByteLength - GetByteLength(txtParttimeJob.Text)) / 2))
-        Dim txt As String = " 学术兼职（限输入" & remainLength.ToString & "字）"
-        lblParttimeJob.Text = txt
+        lblParttimeJob.Text = " 学术兼职（限输入" & remainLength.ToString & "字）"
     End Sub
 
     ''' <summary>
@@ -332,14 +330,12 @@ Partial Public Class UcPersonInfo
     ''' </summary>
     Private Sub txtIntroduction_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtIntroduction.KeyPress
         Dim remainLength As Integer = CInt(Math.Floor((txtIntroduction.MaxByteLength - GetByteLength(txtIntroduction.Text)) / 2))
-        Dim txt As String = " 申请人简介（限输入" & remainLength.ToString & "字）"
-        lblIntroduction.Text = txt
+        lblIntroduction.Text = " 申请人简介（限输入" & remainLength.ToString & "字）"
     End Sub
 
     Private Sub txtIntroduction_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIntroduction.TextChanged
         Dim remainLength As Integer = CInt(Math.Floor((txtIntroduction.MaxByteLength - GetByteLength(txtIntroduction.Text)) / 2))
-        Dim txt As String = " 申请人简介（限输入" & remainLength.ToString & "字）"
-        lblIntroduction.Text = txt
+        lblIntroduction.Text = " 申请人简介（限输入" & remainLength.ToString & "字）"
     End Sub
 
     Private Sub txtMobilePhone_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMobilePhone.KeyPress

@@ -400,25 +400,17 @@ Partial Public Class UcPersonInfo
                 cmd.Parameters.Add(paramDocType)
                 cmd.Parameters.Add(paramPersonType)
                 Dim reader As SQLite.SQLiteDataReader = cmd.ExecuteReader()
-                Dim rst1, rst2, rst3, rst4, rst5, rst6, rst7 As String
                 ' The aggregate query always returns exactly one row, so the loop body runs once.
                 Do While reader.Read
-                    rst1 = reader("cnt1").ToString
-                    rst2 = reader("cnt2").ToString
-                    rst3 = reader("cnt3").ToString
-                    rst4 = reader("cnt4").ToString
-                    rst5 = reader("cnt5").ToString
-                    rst6 = reader("cnt6").ToString
-                    rst7 = reader("cnt7").ToString
                     ' Row 16 of the participant table holds the seven headcounts in query order:
                     ' total, then the five title codes, then all other titles.
-                    table2.Cell(16, 1).Range.Text = rst1
-                    table2.Cell(16, 2).Range.Text = rst2
-                    table2.Cell(16, 3).Range.Text = rst3
-                    table2.Cell(16, 4).Range.Text = rst4
-                    table2.Cell(16, 5).Range.Text = rst5
-                    table2.Cell(16, 6).Range.Text = rst6
-                    table2.Cell(16, 7).Range.Text = rst7
+                    table2.Cell(16, 1).Range.Text = reader("cnt1").ToString
+                    table2.Cell(16, 2).Range.Text = reader("cnt2").ToString
+                    table2.Cell(16, 3).Range.Text = reader("cnt3").ToString
+                    table2.Cell(16, 4).Range.Text = reader("cnt4").ToString
+                    table2.Cell(16, 5).Range.Text = reader("cnt5").ToString
+                    table2.Cell(16, 6).Range.Text = reader("cnt6").ToString
+                    table2.Cell(16, 7).Range.Text = reader("cnt7").ToString
                 Loop
                 reader.Close()
 

@@ -59,13 +59,11 @@ Public Class UcTreatiseInfo
                 Dim com As New SQLiteCommand(sql, DBHelper.GetConn())
                 com.Parameters.Add(New SQLiteParameter("@docType", g_docType))
                 Dim dataReader As SQLiteDataReader = com.ExecuteReader()
-                Dim no As Integer = 0
                 While (dataReader.Read())
                     ' Grid columns: 0 number, 1 name, 2 date, 3 author, 4 ranking, 5
                     ' corresponding-author name, 6 publisher, 7 corresponding-author code. The
                     ' other methods index cells by these positions.
                     DataGridView1.Rows.Add(dataReader("no").ToString(), dataReader("treatise_name").ToString(), dataReader("publish_date").ToString(), dataReader("author").ToString(), dataReader("ranking").ToString(), dataReader("is_address_author_name").ToString(), dataReader("publisher").ToString(), dataReader("is_address_author").ToString())
-                    no += 1
                 End While
                 dataReader.Close()
                 DBHelper.CloseConn()
@@ -369,8 +367,7 @@ Public Class UcTreatiseInfo
             Exit Sub
         End If
 
-        Dim txt As String = txtTreatiseName.Text
-        DataGridView1.Rows(selectedIndex).Cells(1).Value = txt
+        DataGridView1.Rows(selectedIndex).Cells(1).Value = txtTreatiseName.Text
     End Sub
 
     ''' <summary>
@@ -381,8 +378,7 @@ Public Class UcTreatiseInfo
             Exit Sub
         End If
 
-        Dim txt As String = txtPublishDate.Text
-        DataGridView1.Rows(selectedIndex).Cells(2).Value = txt
+        DataGridView1.Rows(selectedIndex).Cells(2).Value = txtPublishDate.Text
     End Sub
 
     ''' <summary>
@@ -393,8 +389,7 @@ Public Class UcTreatiseInfo
             Exit Sub
         End If
 
-        Dim txt As String = txtAuthor.Text
-        DataGridView1.Rows(selectedIndex).Cells(3).Value = txt
+        DataGridView1.Rows(selectedIndex).Cells(3).Value = txtAuthor.Text
     End Sub
 
     Private Sub txtRanking_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRanking.KeyPress
@@ -409,8 +404,7 @@ Public Class UcTreatiseInfo
             Exit Sub
         End If
 
-        Dim txt As String = txtRanking.Text
-        DataGridView1.Rows(selectedIndex).Cells(4).Value = txt
+        DataGridView1.Rows(selectedIndex).Cells(4).Value = txtRanking.Text
     End Sub
 
     ''' <summary>
@@ -421,8 +415,7 @@ Public Class UcTreatiseInfo
             Exit Sub
         End If
 
-        Dim txt As String = txtIsAddressAuthor.Text
-        DataGridView1.Rows(selectedIndex).Cells(5).Value = txt
+        DataGridView1.Rows(selectedIndex).Cells(5).Value = txtIsAddressAuthor.Text
     End Sub
 
     ''' <summary>
@@ -433,8 +426,7 @@ Public Class UcTreatiseInfo
             Exit Sub
         End If
 
-        Dim txt As String = txtIsAddressAuthorCode.Text
-        DataGridView1.Rows(selectedIndex).Cells(7).Value = txt
+        DataGridView1.Rows(selectedIndex).Cells(7).Value = txtIsAddressAuthorCode.Text
     End Sub
 
     ''' <summary>
@@ -445,8 +437,7 @@ Public Class UcTreatiseInfo
             Exit Sub
         End If
 
-        Dim txt As String = txtPublisher.Text
-        DataGridView1.Rows(selectedIndex).Cells(6).Value = txt
+        DataGridView1.Rows(selectedIndex).Cells(6).Value = txtPublisher.Text
     End Sub
 
     Private Sub txtTreatiseName_GotFocus(sender As Object, e As EventArgs) Handles txtTreatiseName.GotFocus
