@@ -518,7 +518,7 @@ Public Class FrmIxnoVia_basic
         ke = e.KeyChar.ToString()
         ' Enter in the code search box runs the query. Focus then returns to the box so the user
         ' can keep typing.
-        If ke = ChrW(13) And Me.txtCodeParm.Focused Then
+        If ke = vbCr And Me.txtCodeParm.Focused Then
             Me.btnQuery.Focus()
             Me.btnQuery.PerformClick()
             Me.txtCodeParm.Focus()

@@ -224,8 +224,7 @@ Public Class UcBaseInfo_basic2
     End Sub
 
     Public Function GetRowsCount() As Integer Implements IUserControl.GetRowsCount
-        ' False converts to 0 rows.
-        Return False
+        Return 0
     End Function
 
     Public Sub MoveDown() Implements IUserControl.MoveDown

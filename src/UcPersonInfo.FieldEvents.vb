@@ -254,7 +254,7 @@ Partial Public Class UcPersonInfo
     ''' character.
     ''' </summary>
     Private Sub txtDegree1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDegree1.KeyPress
-        If e.KeyChar = Chr(8) Then
+        If e.KeyChar = ControlChars.Back Then
             ' Text and label are cleared together, so the label never shows a degree the box no
             ' longer holds.
             Me.txtDegree1.Text = ""
@@ -267,7 +267,7 @@ Partial Public Class UcPersonInfo
     End Sub
 
     Private Sub txtDegree2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDegree2.KeyPress
-        If e.KeyChar = Chr(8) Then
+        If e.KeyChar = ControlChars.Back Then
             Me.txtDegree2.Text = ""
             Me.lblDegree2.Text = ""
             e.Handled = False '允许退格
@@ -280,7 +280,7 @@ Partial Public Class UcPersonInfo
     ''' Same rule as the degree boxes, but there is no label to clear.
     ''' </summary>
     Private Sub txtCode1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCode1.KeyPress
-        If e.KeyChar = Chr(8) Then
+        If e.KeyChar = ControlChars.Back Then
             Me.txtCode1.Text = ""
             e.Handled = False '允许退格
         Else
@@ -289,7 +289,7 @@ Partial Public Class UcPersonInfo
     End Sub
 
     Private Sub txtCode2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCode2.KeyPress
-        If e.KeyChar = Chr(8) Then
+        If e.KeyChar = ControlChars.Back Then
             Me.txtCode2.Text = ""
             e.Handled = False '允许退格
         Else
@@ -298,7 +298,7 @@ Partial Public Class UcPersonInfo
     End Sub
 
     Private Sub txtCode3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCode3.KeyPress
-        If e.KeyChar = Chr(8) Then
+        If e.KeyChar = ControlChars.Back Then
             Me.txtCode3.Text = ""
             e.Handled = False '允许退格
         Else

@@ -227,7 +227,7 @@ Friend Module UtilsModule
         Catch ex As Exception
             ' Errors are shown, not rethrown, and the tree keeps whatever nodes were added before
             ' the failure.
-            MsgBox(ex.Message, 0 + 0, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "提示")
         Finally
             tv.EndUpdate()
             DBHelper.CloseConn()
@@ -491,7 +491,7 @@ Friend Module UtilsModule
             e.Cancel = True
             Dim strError As String = "《"
             strError &= treeNode.Text & "》正在编辑中，请保存后再进行窗体关闭。" & Environment.NewLine & "如果不保存，请点击取消。"
-            MsgBox(strError, 0 + 0, "提示")
+            MsgBox(strError, MsgBoxStyle.OkOnly, "提示")
             Return True
         Else
             Return False
@@ -538,7 +538,7 @@ Friend Module UtilsModule
 
 #Region "弹出提示信息"
     Public Sub alertMsg(ByVal msg As String, Optional ByVal title As String = "提示")
-        MsgBox(msg, 0 + 0, title)
+        MsgBox(msg, MsgBoxStyle.OkOnly, title)
     End Sub
 #End Region
 
