@@ -5,8 +5,8 @@
 Public Class UcEnterWord
     Implements IUserControl
 
-    '保存word 时选择的开始位置
-    Dim selectionStart As String
+    '该栏目在word中开始处的书签
+    Dim bookMarkStart As String
 
 
     Public Sub New()
@@ -14,7 +14,7 @@ Public Class UcEnterWord
         Me.Dock = System.Windows.Forms.DockStyle.Fill
     End Sub
 
-    Public Sub New(content As String, selectionStart As String)
+    Public Sub New(content As String, bookMarkStart As String)
 
         ' 此调用是设计器所必需的。
         InitializeComponent()
@@ -22,7 +22,7 @@ Public Class UcEnterWord
         ' 在 InitializeComponent() 调用之后添加任何初始化。
         Me.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtContent.Text = content
-        Me.selectionStart = selectionStart
+        Me.bookMarkStart = bookMarkStart
     End Sub
 
     '点击跳转word
@@ -40,11 +40,8 @@ Public Class UcEnterWord
     ''' </summary>
     ''' <remarks></remarks>
     Sub EnterEvent()
-        Dim exit_ As Boolean
-        ' selectionStart is used as a bookmark name, not as a character position.
-        exit_ = g_doc.Bookmarks.Exists(selectionStart)
-        If exit_ = True Then
-            g_doc.Application.Selection.GoTo(Microsoft.Office.Interop.Word.WdGoToItem.wdGoToBookmark, , , selectionStart)          '将点定在上个word的结尾处
+        If g_doc.Bookmarks.Exists(bookMarkStart) Then
+            g_doc.Application.Selection.GoTo(Microsoft.Office.Interop.Word.WdGoToItem.wdGoToBookmark, , , bookMarkStart)          '将点定在上个word的结尾处
         End If
         ' The window closes whether or not the bookmark was found.
         g_form.Close()

@@ -14,7 +14,7 @@ Public Class DialogTests
         ClearData()
         OnUi(Sub()
                  RunDialog(OpenCopy(document), Sub(form)
-                                                   Dim field As FieldInfo = GetType(UcEnterWord).GetField("selectionStart", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                                   Dim field As FieldInfo = GetType(UcEnterWord).GetField("bookMarkStart", BindingFlags.NonPublic Or BindingFlags.Instance)
                                                    Dim sections = _UCTables.Values.OfType(Of UcEnterWord)().ToList()
                                                    Assert.NotEmpty(sections)
                                                    Assert.All(sections, Sub(uc) Assert.True(g_doc.Bookmarks.Exists(CStr(field.GetValue(uc))), CStr(field.GetValue(uc))))
