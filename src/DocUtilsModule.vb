@@ -34,15 +34,15 @@ Module DocUtilsModule
         Dim affectedRows As Integer = 0
         Try
             Dim sql As String = "UPDATE word_info SET password=@password,locked=@locked,filename=@fileName where type=@docType"
-            Dim paramP As SQLiteParameter = New SQLiteParameter("@docType", docType)
-            Dim paramM As SQLiteParameter = New SQLiteParameter("@password", password)
-            Dim paramC As SQLiteParameter = New SQLiteParameter("@locked", locked)
-            Dim paramF As SQLiteParameter = New SQLiteParameter("@fileName", fileName)
+            Dim paramDocType As SQLiteParameter = New SQLiteParameter("@docType", docType)
+            Dim paramPassword As SQLiteParameter = New SQLiteParameter("@password", password)
+            Dim paramLocked As SQLiteParameter = New SQLiteParameter("@locked", locked)
+            Dim paramFileName As SQLiteParameter = New SQLiteParameter("@fileName", fileName)
             Dim comm As SQLiteCommand = New SQLiteCommand(sql, DBHelper.GetConn())
-            comm.Parameters.Add(paramP)
-            comm.Parameters.Add(paramM)
-            comm.Parameters.Add(paramC)
-            comm.Parameters.Add(paramF)
+            comm.Parameters.Add(paramDocType)
+            comm.Parameters.Add(paramPassword)
+            comm.Parameters.Add(paramLocked)
+            comm.Parameters.Add(paramFileName)
 
             DBHelper.OpenConn()
             affectedRows = comm.ExecuteNonQuery

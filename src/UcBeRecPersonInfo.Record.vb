@@ -10,7 +10,7 @@ Partial Public Class UcBeRecPersonInfo
   Private Sub init()
     Try
       '打开数据库
-      If (DbHelper.OpenConn()) Then
+      If (DBHelper.OpenConn()) Then
         ' Each code column is turned into its display name by a scalar subquery on code_info
         ' filtered by tag. A code with no match gives NULL, which shows as an empty box while the
         ' label still holds the code. work_unit_name is stored as text, so it is read directly.
@@ -19,7 +19,7 @@ Partial Public Class UcBeRecPersonInfo
         ' Only rows with personnel_type "1" for the current g_docType are read, the same key
         ' InsertToWord deletes and inserts on.
         Dim paramPersonType As New SQLiteParameter("@personnelType", "1")
-        Dim command As New SQLiteCommand(sqlStr, DbHelper.GetConn())
+        Dim command As New SQLiteCommand(sqlStr, DBHelper.GetConn())
         command.Parameters.Add(paramDoctype)
         command.Parameters.Add(paramPersonType)
         Dim sqlreader As SQLiteDataReader = command.ExecuteReader()
@@ -88,7 +88,7 @@ Partial Public Class UcBeRecPersonInfo
     Finally
       ' Runs on every path, including when OpenConn returned False. A load error is shown and
       ' leaves the fields as they were.
-      DbHelper.CloseConn()
+      DBHelper.CloseConn()
     End Try
   End Sub
 
@@ -293,19 +293,19 @@ Partial Public Class UcBeRecPersonInfo
   ''' </summary>
   Private Function InsertToWord() As Boolean
     Try
-      If (DbHelper.OpenConn()) Then
+      If (DBHelper.OpenConn()) Then
         '页面点击保存时，先将目前数据库中的此记录删除，再重新插入
         Dim delStr As String = "delete from pesonnel_info where doc_type=@docType and personnel_type=@personnelType"
         Dim delParamDoctype As New SQLiteParameter("@docType", g_docType)
         Dim delParamPersonType As New SQLiteParameter("@personnelType", "1")
-        Dim delCommand As New SQLiteCommand(delStr, DbHelper.GetConn())
+        Dim delCommand As New SQLiteCommand(delStr, DBHelper.GetConn())
         delCommand.Parameters.Add(delParamDoctype)
         delCommand.Parameters.Add(delParamPersonType)
         delCommand.ExecuteNonQuery()
         '将页面数据插入到数据库中，同时要将数据设置到Word的书签中
         Dim sqlStr As String = "insert into pesonnel_info(ranking,name_simplified,name_phoneticize,nation,sex,birthday,credentials_type,credentials_code,industry,technical_title,technical_title_date,administrative_duties,diploma,is_doctoral_supervisor,postdoctoral,fax_number,final_degree,award_date,award_area,award_school,office_phone,home_phone,mobile_phone,email,personal_webpage,work_unit,work_unit_name,department,address,postal_code,language1,language2,degree1,degree2,code1,code2,code3,parttime_job,introduction,personnel_type,doc_type) VALUES (@ranking,@name_simplified,@name_phoneticize,@nation,@sex,@birthday,@credentials_type,@credentials_code,@industry,@technical_title,@technical_title_date,@administrative_duties,@diploma,@is_doctoral_supervisor,@postdoctoral,@fax_number,@final_degree,@award_date,@award_area,@award_school,@office_phone,@home_phone,@mobile_phone,@email,@personal_webpage,@work_unit,@work_unit_name,@department,@address,@postal_code,@language1,@language2,@degree1,@degree2,@code1,@code2,@code3,@parttime_job,@introduction,@personnel_type,@doc_type)"
 
-        Dim command As New SQLiteCommand(sqlStr, DbHelper.GetConn())
+        Dim command As New SQLiteCommand(sqlStr, DBHelper.GetConn())
         ' ranking is always 1 for this record.
         command.Parameters.Add(New SQLiteParameter("@ranking", 1))
         command.Parameters.Add(New SQLiteParameter("@name_simplified", txtNameSimplified.Text))
@@ -389,7 +389,7 @@ Partial Public Class UcBeRecPersonInfo
       alertMsg(ex.Message, "提示")
       Return False
     Finally
-      DbHelper.CloseConn()
+      DBHelper.CloseConn()
     End Try
     Return True
   End Function
